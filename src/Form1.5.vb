@@ -488,6 +488,11 @@ Partial Public Class Form1
 		Konfig.Show()
 	End Sub
 	
+	Private Sub RHeader_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RHeader.MouseDown
+		' Minus the point where the window was grabbed, for RHeader_MouseMove.
+		mouseOffset = New Point(-e.X - RHeader.Left, -e.Y - RHeader.Top)
+	End Sub
+
 	Private Sub RHeader_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RHeader.MouseMove
 		If e.Button = Windows.Forms.MouseButtons.Left Then
 			Dim p As Point

@@ -21,6 +21,13 @@ Public Class Konfig
     End Sub
 
     ''' <summary>
+    ''' Keeps minus the point where the window was grabbed, for SetupHeader_MouseMove.
+    ''' </summary>
+    Private Sub SetupHeader_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouseOffset = New Point(-e.X - SetupHeader.Left, -e.Y - SetupHeader.Top)
+    End Sub
+
+    ''' <summary>
     ''' Leaving without saving still applies the foreground flags and the decrypt key to the running
     ''' session. The key lasts only until the next reload. TopMost is only switched on here;
     ''' unchecking takes effect only after a save and reload.

@@ -182,6 +182,12 @@ Public Class RRliste
         ' the label does not move.
         Ueberschrift.Parent = RRlisteUeberschrift
     End Sub
+    ''' <summary>
+    ''' Keeps minus the point where the window was grabbed, for Ueberschrift_MouseMove.
+    ''' </summary>
+    Private Sub Ueberschrift_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouseOffset = New Point(-e.X - Ueberschrift.Left, -e.Y - Ueberschrift.Top)
+    End Sub
     Private Sub Ueberschrift_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ueberschrift.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim newLocation As Point = Control.MousePosition

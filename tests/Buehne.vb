@@ -1,0 +1,91 @@
+Imports System.Reflection
+Imports System.Threading
+Imports ixbeDex
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The stage every test plays on: one UI thread for all tests, as the program has one, a fresh
+''' temporary working folder (the program keeps its files in the current folder) and fresh
+''' default forms.
+''' </summary>
+Public Module Buehne
+    Private uiThread As Thread
+    Private bote As Control
+
+    ''' <summary>Runs a test's steps on the UI thread in a new working folder and rethrows its failure.</summary>
+    Public Sub Spiele(ByVal schritte As Action)
+        If uiThread Is Nothing Then
+            Dim bereit As New ManualResetEvent(False)
+            uiThread = New Thread(Sub()
+                                      bote = New Control()
+                                      bote.CreateControl()
+                                      bereit.Set()
+                                      Application.Run()
+                                  End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+            bereit.WaitOne()
+        End If
+        Dim fehler As Exception = Nothing
+        bote.Invoke(New Action(Sub()
+                                   Dim ordner As String = Path.Combine(Path.GetTempPath(), "ixbeDex-test-" & Guid.NewGuid().ToString("N"))
+                                   Directory.CreateDirectory(ordner)
+                                   Environment.CurrentDirectory = ordner
+                                   Try
+                                       schritte()
+                                   Catch ex As Exception
+                                       fehler = ex
+                                   Finally
+                                       Aufraeumen()
+                                   End Try
+                               End Sub))
+        If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
+    End Sub
+
+    ''' <summary>Disposes the default forms, so that the next test starts the program anew.</summary>
+    Private Sub Aufraeumen()
+        With ixbeDex.My.MyProject.Forms
+            .Form1 = Nothing
+            .Konfig = Nothing
+            .RRliste = Nothing
+            .Dictate = Nothing
+        End With
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The program's main window, shown so that Form1_Load runs, as My.Application does.</summary>
+    Public Function Starte() As Form1
+        Dim f As Form1 = ixbeDex.My.MyProject.Forms.Form1
+        ' The program's link threads are foreground threads that End stops; here they must not
+        ' keep the test run alive.
+        For Each feld As String In {"mainthread", "t", "t2", "t3", "t4", "t5", "iQMt", "iQMt2", "iQMt3", "iQMt4", "iQMt5"}
+            CType(GetType(Form1).GetField(feld, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(f), Thread).IsBackground = True
+        Next
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Lets the UI thread work until the condition holds or the time is up.</summary>
+    Public Function Warte(ByVal bedingung As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        Dim uhr As Stopwatch = Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            If bedingung() Then Return True
+            Thread.Sleep(10)
+        Loop While uhr.ElapsedMilliseconds < ms
+        Return bedingung()
+    End Function
+
+    ''' <summary>Lets the UI thread work for the given time.</summary>
+    Public Sub Pause(ByVal ms As Integer)
+        Warte(Function() False, ms)
+    End Sub
+
+    ''' <summary>Calls a private member of the program by name, as its own handlers do.</summary>
+    Public Function Rufe(ByVal ziel As Object, ByVal name As String, ParamArray args As Object()) As Object
+        Return ziel.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(ziel, args)
+    End Function
+End Module

@@ -510,7 +510,7 @@ Partial Public Class Form1
 			Dim IV As Byte()
 			' The key is the 16-byte MD5 hash of a fixed passphrase, so every call encrypts with
 			' the same AES-128 key.
-			Dim PwKey As Byte() = md5.ComputeHash(System.Text.Encoding.UTF8.GetBytes("<encryption-passphrase>"))
+			Dim PwKey As Byte() = md5.ComputeHash(System.Text.Encoding.UTF8.GetBytes("ENCRYPTION_KEY_PLACEHOLDER"))
 			md5.Clear()
 			Rij.Key = PwKey
 			' A fresh random IV is made on every call, so the same text gives different output

@@ -446,13 +446,13 @@ Partial Public Class Form1
 
             If AbisZ.Tag = "" Then
 
-                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Ascending Select f
-                MainLog.DataSource = New List(Of System.IO.FileInfo)(q2)
+                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Ascending Select f.Name
+                MainLog.DataSource = New List(Of String)(q2)
 
             Else
 
-                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Descending Select f
-                MainLog.DataSource = New List(Of System.IO.FileInfo)(q2)
+                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Descending Select f.Name
+                MainLog.DataSource = New List(Of String)(q2)
 
             End If
 
@@ -619,13 +619,13 @@ Partial Public Class Form1
 
             If AbisZ.Tag = "" Then
 
-                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Ascending Select f
-                MainLog.DataSource = New List(Of System.IO.FileInfo)(q2)
+                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Ascending Select f.Name
+                MainLog.DataSource = New List(Of String)(q2)
 
             Else
 
-                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Descending Select f
-                MainLog.DataSource = New List(Of System.IO.FileInfo)(q2)
+                Dim q2 = From f As System.IO.FileInfo In files Order By f.Name Descending Select f.Name
+                MainLog.DataSource = New List(Of String)(q2)
 
 
             End If

@@ -470,8 +470,8 @@ Partial Public Class Form1
             ' same, timer ticks leave the current selection alone.
             If (CntFile.Count <> MainLog.Items.Count) Then
                 ' Newest names come first because the list is sorted by name in descending order.
-                Dim sortedList = From f In CntFile Order By f.Name Descending
-                MainLog.DataSource = New List(Of FileInfo)(sortedList)
+                Dim sortedList = From f In CntFile Order By f.Name Descending Select f.Name
+                MainLog.DataSource = New List(Of String)(sortedList)
                 LabEintr.Text = MainLog.Items.Count.ToString
             End If
 

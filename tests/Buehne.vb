@@ -89,3 +89,45 @@ Public Module Buehne
         Return ziel.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(ziel, args)
     End Function
 End Module
+
+''' <summary>Answers the program's dialogs (MsgBox, InputBox, folder dialogs) as a user would.</summary>
+Public Module Dialoge
+    Private ReadOnly antworten As New Queue(Of Action(Of Form))
+    Private WithEvents uhr As New System.Windows.Forms.Timer With {.Interval = 100}
+
+    ''' <summary>The next dialog that opens is answered with the button of this text.</summary>
+    Public Sub Antworte(ByVal beschriftung As String, Optional ByVal vorher As Action(Of Form) = Nothing)
+        antworten.Enqueue(Sub(dialog)
+                              If vorher IsNot Nothing Then vorher(dialog)
+                              Knopf(dialog, beschriftung).PerformClick()
+                          End Sub)
+        uhr.Start()
+    End Sub
+
+    Public ReadOnly Property Offen As Integer
+        Get
+            Return antworten.Count
+        End Get
+    End Property
+
+    Private Function Knopf(ByVal c As Control, ByVal text As String) As Button
+        For Each kind As Control In c.Controls
+            If TypeOf kind Is Button AndAlso kind.Text.Replace("&", "") = text Then Return CType(kind, Button)
+            Dim b As Button = Knopf(kind, text)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    Private Sub uhr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles uhr.Tick
+        If antworten.Count = 0 Then uhr.Stop() : Exit Sub
+        For Each dialog As Form In Application.OpenForms
+            If dialog.Modal AndAlso dialog.Visible Then
+                uhr.Stop()
+                antworten.Dequeue()(dialog)
+                uhr.Start()
+                Exit Sub
+            End If
+        Next
+    End Sub
+End Module

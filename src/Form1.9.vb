@@ -576,10 +576,11 @@ Partial Public Class Form1
             Dim sx As Integer = MainLog.SelectedIndex
             If sx + 1 < MainLog.Items.Count Then
                 sx = MainLog.SelectedIndex
-                ' Clearing the selection first makes SelectedItems(0) return only the newly chosen
+                ' Unselecting the old entry after choosing the new one makes SelectedItems(0) return
+                ' only the newly chosen entry; a bound list that is emptied would select its first
                 ' entry. At the last entry nothing happens; there is no wrap to the start.
-                MainLog.SelectedIndex = -1
                 MainLog.SelectedIndex = sx + 1
+                MainLog.SetSelected(sx, False)
                 OrgUrl.Text = MainLog.SelectedItems(0).ToString
 
                 StringDisplay()
@@ -597,8 +598,8 @@ Partial Public Class Form1
             ' At the first entry nothing happens.
             If sx - 1 > -1 Then
                 sx = MainLog.SelectedIndex
-                MainLog.SelectedIndex = -1
                 MainLog.SelectedIndex = sx - 1
+                MainLog.SetSelected(sx, False)
                 OrgUrl.Text = MainLog.SelectedItems(0).ToString
 
                 StringDisplay()

@@ -79,6 +79,11 @@ Public Module Buehne
         Return bedingung()
     End Function
 
+    ''' <summary>Waits for the condition and fails, naming the test's line, when it does not come.</summary>
+    Public Sub Erwarte(ByVal bedingung As Func(Of Boolean), Optional ByVal ms As Integer = 5000, <System.Runtime.CompilerServices.CallerLineNumber> Optional ByVal zeile As Integer = 0)
+        Assert.True(Warte(bedingung, ms), "still not so at line " & zeile)
+    End Sub
+
     ''' <summary>Lets the UI thread work for the given time.</summary>
     Public Sub Pause(ByVal ms As Integer)
         Warte(Function() False, ms)

@@ -12,4 +12,20 @@ Public Class J01StartTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub StartAppliesSetupUserSetupAndWindowPlace()
+        Spiele(Sub()
+                   Einrichten(Ablage())
+                   ixbeDex.My.MyProject.Forms.Konfig = Nothing
+                   File.WriteAllLines("PlayerPos.txt", {"120", "80"})
+                   File.WriteAllText("iPlayer_User_Setup.xml", "<User_Setup><General Show=""ON"" Loop=""ON"" Periode=""2026_11"" /></User_Setup>")
+                   Dim f As Form1 = Starte()
+                   Assert.Equal("Desk 1", f.RHeader.Text)
+                   Assert.Equal("Ready", f.SysStatus.Text)
+                   Assert.Equal(New Point(120, 80), f.Location)
+                   Assert.Equal(Color.GreenYellow, f.LedLoop.BackColor)
+                   Assert.Equal(Aufnahmen, Liste(f))
+               End Sub)
+    End Sub
+
 End Class

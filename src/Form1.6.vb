@@ -665,7 +665,8 @@ Partial Public Class Form1
     Private Sub Period_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Period.SelectedIndexChanged
 
         Periode = Period.Text
-        If Periode <> "" Then BrowseRecords()
+        ' In rescue mode BrowseInstant sets the period and lists the month itself, newest first.
+        If Periode <> "" And InstantPlay.Tag = "" Then BrowseRecords()
 
     End Sub
 

@@ -442,7 +442,9 @@ Partial Public Class Form1
             zstop = "*"
             zstart = Mid(track, 9, 2)
 
-            Dim files As System.IO.FileInfo() = dir.GetFiles(track)
+            ' The remote control sends the name in capitals; the name is matched regardless of case,
+            ' as the Windows file system does.
+            Dim files As System.IO.FileInfo() = Array.FindAll(dir.GetFiles(), Function(d) String.Equals(d.Name, track, StringComparison.OrdinalIgnoreCase))
 
             If AbisZ.Tag = "" Then
 

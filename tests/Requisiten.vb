@@ -88,3 +88,48 @@ Public Module Maus
         Application.DoEvents()
     End Sub
 End Module
+
+''' <summary>A line-based TCP peer on this machine, standing in for the recorder or the iQM server.</summary>
+Public Class Gegenstelle
+    Implements IDisposable
+    Private ReadOnly horcher As System.Net.Sockets.TcpListener
+    Private verbindung As System.Net.Sockets.TcpClient
+    Private schreiber As StreamWriter
+    Private ReadOnly zeilen As New System.Collections.Concurrent.ConcurrentQueue(Of String)
+    Public ReadOnly Port As Integer
+
+    Public Sub New()
+        horcher = New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+        horcher.Start()
+        Port = CType(horcher.LocalEndpoint, System.Net.IPEndPoint).Port
+        horcher.BeginAcceptTcpClient(Sub(ar)
+                                         verbindung = horcher.EndAcceptTcpClient(ar)
+                                         schreiber = New StreamWriter(verbindung.GetStream()) With {.AutoFlush = True}
+                                         Dim leser As New StreamReader(verbindung.GetStream())
+                                         Try
+                                             Do
+                                                 Dim zeile As String = leser.ReadLine()
+                                                 If zeile Is Nothing Then Exit Do
+                                                 zeilen.Enqueue(zeile)
+                                             Loop
+                                         Catch
+                                         End Try
+                                     End Sub, Nothing)
+    End Sub
+
+    ''' <summary>Waits, letting the program work, for the next line it sends, passing over the lines named.</summary>
+    Public Function Lies(Optional ByVal ms As Integer = 15000, Optional ByVal ohne As String = Nothing) As String
+        Dim zeile As String = Nothing
+        Warte(Function() zeilen.TryDequeue(zeile) AndAlso zeile <> ohne, ms)
+        Return zeile
+    End Function
+
+    Public Sub Sende(ByVal zeile As String)
+        schreiber.WriteLine(zeile)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If verbindung IsNot Nothing Then verbindung.Close()
+        horcher.Stop()
+    End Sub
+End Class

@@ -1,0 +1,43 @@
+Imports System.Net.Sockets
+Imports ixbeDex
+
+Public Class J18RemoteControlTests
+
+    <Fact>
+    Public Sub ClientLinesDriveThePlayer()
+        Spiele(Sub()
+                   Dim frei As New TcpListener(System.Net.IPAddress.Loopback, 0)
+                   frei.Start()
+                   Dim port As Integer = CType(frei.LocalEndpoint, System.Net.IPEndPoint).Port
+                   frei.Stop()
+                   Einrichten(Ablage(20), Sub(k) k.RCport.Text = port.ToString())
+                   Dim f As Form1 = Starte()
+                   Assert.True(f.LabRC.Visible)
+                   ZeigeMonat(f)
+                   Klicke(f.MainLog, 1)
+                   Dim client As New TcpClient()
+                   Erwarte(Function()
+                               Try
+                                   client.Connect("127.0.0.1", port)
+                               Catch
+                               End Try
+                               Return client.Connected
+                           End Function)
+                   Using w As New StreamWriter(client.GetStream()) With {.AutoFlush = True}
+                       w.WriteLine("PLAY 1")
+                       w.WriteLine("IPLPLAY")
+                       Pause(300)
+                       Assert.Equal(0, f.JobBuffer.Items.Count)
+                       w.WriteLine("IPLPLAY 1")
+                       Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(1))
+                       w.WriteLine("IPLSTOP 1")
+                       Erwarte(Function() f.Status.Text = "Stop")
+                       w.WriteLine("IPLEJEC 1")
+                       Erwarte(Function() f.Status.Text = "Eject" AndAlso f.OrgUrl.Text = "")
+                       w.WriteLine("IPLTRAC_" & Aufnahmen(3) & " 1")
+                       Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(3))
+                   End Using
+               End Sub)
+    End Sub
+
+End Class

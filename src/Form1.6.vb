@@ -666,9 +666,11 @@ Partial Public Class Form1
 
     Private Sub Period_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Period.SelectedIndexChanged
 
-        Periode = Period.Text
+        ' In the archive the list holds years and the records lie in the backup folder itself, so
+        ' the period stays empty there, as Archiv_Click sets it.
+        If Not ArchievEin Then Periode = Period.Text
         ' In rescue mode BrowseInstant sets the period and lists the month itself, newest first.
-        If Periode <> "" And InstantPlay.Tag = "" Then BrowseRecords()
+        If Period.Text <> "" And InstantPlay.Tag = "" Then BrowseRecords()
 
     End Sub
 

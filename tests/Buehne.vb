@@ -12,12 +12,20 @@ Imports ixbeDex
 Public Module Buehne
     Private uiThread As Thread
     Private bote As Control
+    Private imLauf As Exception
 
     ''' <summary>Runs a test's steps on the UI thread in a new working folder and rethrows its failure.</summary>
     Public Sub Spiele(ByVal schritte As Action)
         If uiThread Is Nothing Then
             Dim bereit As New ManualResetEvent(False)
             uiThread = New Thread(Sub()
+                                      ' An error in an event handler fails the test instead of opening
+                                      ' Mono's modal error dialog. Mono still delivers some messages to
+                                      ' the window of a form already disposed; those errors are not the
+                                      ' program's.
+                                      AddHandler Application.ThreadException, Sub(s, e)
+                                                                                  If Not TypeOf e.Exception Is ObjectDisposedException Then imLauf = e.Exception
+                                                                              End Sub
                                       bote = New Control()
                                       bote.CreateControl()
                                       bereit.Set()
@@ -41,16 +49,31 @@ Public Module Buehne
                                        Aufraeumen()
                                    End Try
                                End Sub))
+        If fehler Is Nothing Then fehler = imLauf
+        imLauf = Nothing
         If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
     End Sub
 
-    ''' <summary>Disposes the default forms, so that the next test starts the program anew.</summary>
+    ''' <summary>The main window of the running test.</summary>
+    Private gestartet As Form1
+
+    ''' <summary>
+    ''' Disposes the default forms, so that the next test starts the program anew. The links to the
+    ''' recorder and iQM are closed first: their reader threads run while the link is connected.
+    ''' </summary>
     Private Sub Aufraeumen()
+        If gestartet IsNot Nothing Then
+            For Each feld As String In {"client", "iQMclient"}
+                CType(GetType(Form1).GetField(feld, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(gestartet), System.Net.Sockets.TcpClient).Close()
+            Next
+            gestartet = Nothing
+        End If
+        ' Form1 goes last: the recall list's Disposed handler still reads Form1.Pfad.
         With ixbeDex.My.MyProject.Forms
-            .Form1 = Nothing
-            .Konfig = Nothing
             .RRliste = Nothing
             .Dictate = Nothing
+            .Konfig = Nothing
+            .Form1 = Nothing
         End With
         Application.DoEvents()
     End Sub
@@ -65,6 +88,7 @@ Public Module Buehne
         Next
         f.Show()
         Application.DoEvents()
+        gestartet = f
         Return f
     End Function
 

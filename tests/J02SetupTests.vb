@@ -11,7 +11,15 @@ Public Class J02SetupTests
                    Dim k As Konfig = ixbeDex.My.MyProject.Forms.Konfig
                    Assert.True(k.Visible)
                    k.PlayerName.Text = "Desk 7"
-                   k.PlStorePath.Text = store
+                   k.FolderBrowserDialog1.SelectedPath = store.TrimEnd("/"c)
+                   Antworte("OK")
+                   k.SetPlayerPath.PerformClick()
+                   Assert.Equal(store.TrimEnd("/"c) & "\", k.PlStorePath.Text)
+                   k.FolderBrowserDialog1.SelectedPath = Environment.CurrentDirectory
+                   Antworte("OK")
+                   k.SetBackup.PerformClick()
+                   Assert.Equal(Environment.CurrentDirectory, k.BUPath.Text)
+                   store = k.PlStorePath.Text
                    k.AlDelete.Checked = True
                    k.AlCopy.Checked = False
                    k.AllCutOut.Checked = True

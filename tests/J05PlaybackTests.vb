@@ -43,10 +43,7 @@ Public Class J05PlaybackTests
     <Fact>
     Public Sub StopWindAndCountDown()
         Spiele(Sub()
-                   Einrichten(Ablage(20))
-                   Dim f As Form1 = Starte()
-                   ZeigeMonat(f)
-                   Klicke(f.MainLog, 2)
+                   Dim f As Form1 = Waehle(2, 20)
                    f.ButPlay.PerformClick()
                    Erwarte(Function() f.LabMaxDur2.Text = "00:00:20")
                    f.ButFF.PerformClick()
@@ -67,10 +64,7 @@ Public Class J05PlaybackTests
     <Fact>
     Public Sub NextAndPreviousRecord()
         Spiele(Sub()
-                   Einrichten(Ablage(20))
-                   Dim f As Form1 = Starte()
-                   ZeigeMonat(f)
-                   Klicke(f.MainLog, 1)
+                   Dim f As Form1 = Waehle(1, 20)
                    f.ButPlay.PerformClick()
                    Erwarte(Function() f.OrgUrl.Text = Aufnahmen(1) AndAlso f.Status.Text = "Play")
                    f.NextRecord.PerformClick()

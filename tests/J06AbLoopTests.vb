@@ -5,10 +5,7 @@ Public Class J06AbLoopTests
     <Fact>
     Public Sub PlaybackJumpsBackFromBToA()
         Spiele(Sub()
-                   Einrichten(Ablage(20))
-                   Dim f As Form1 = Starte()
-                   ZeigeMonat(f)
-                   Klicke(f.MainLog, 0)
+                   Dim f As Form1 = Waehle(0, 20)
                    f.ButPlay.PerformClick()
                    Erwarte(Function() f.RecPosition2.Maximum = 20)
                    f.RecPosition2.Value = 2
@@ -43,10 +40,7 @@ Public Class J06AbLoopTests
     <Fact>
     Public Sub AussLoopSetsAThenBThenSwitches()
         Spiele(Sub()
-                   Einrichten(Ablage(20))
-                   Dim f As Form1 = Starte()
-                   ZeigeMonat(f)
-                   Klicke(f.MainLog, 0)
+                   Dim f As Form1 = Waehle(0, 20)
                    f.ButPlay.PerformClick()
                    Erwarte(Function() f.RecPosition2.Maximum = 20)
                    f.RecPosition2.Value = 125 Mod 20

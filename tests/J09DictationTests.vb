@@ -5,10 +5,7 @@ Public Class J09DictationTests
     <Fact>
     Public Sub DictationWindowDrivesThePlayer()
         Spiele(Sub()
-                   Einrichten(Ablage(20))
-                   Dim f As Form1 = Starte()
-                   ZeigeMonat(f)
-                   Klicke(f.MainLog, 0)
+                   Dim f As Form1 = Waehle(0, 20)
                    f.ButDic.PerformClick()
                    Dim d As Dictate = ixbeDex.My.MyProject.Forms.Dictate
                    Assert.True(d.Visible)

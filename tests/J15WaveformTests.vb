@@ -5,10 +5,7 @@ Public Class J15WaveformTests
     <Fact>
     Public Sub Button5DrawsTheSelectedRecording()
         Spiele(Sub()
-                   Einrichten(Ablage())
-                   Dim f As Form1 = Starte()
-                   ZeigeMonat(f)
-                   Klicke(f.MainLog, 0)
+                   Dim f As Form1 = Waehle(0)
                    f.Button5.PerformClick()
                    Dim bild As Bitmap = CType(f.picWave.Image, Bitmap)
                    Assert.Equal(f.picWave.Size, bild.Size)

@@ -68,6 +68,15 @@ Public Module Requisiten
         f.Period.SelectedItem = monat
     End Sub
 
+    ''' <summary>Starts the program on the store of recordings and selects one of the month's list.</summary>
+    Public Function Waehle(ByVal index As Integer, Optional ByVal sekunden As Double = 2) As Form1
+        Einrichten(Ablage(sekunden))
+        Dim f As Form1 = Starte()
+        ZeigeMonat(f)
+        Klicke(f.MainLog, index)
+        Return f
+    End Function
+
     Public Function Liste(ByVal f As Form1) As String()
         Dim namen As New List(Of String)
         For Each item As Object In f.MainLog.Items

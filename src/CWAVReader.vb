@@ -468,9 +468,8 @@ Friend Class CWAVReader
         ' the first 4, and the last element stays 0.
         ReDim MyInt(0 To (CInt(x.BaseStream.Length / 2)))
         For Index = 0 To MyInt.Length - 2
-            ' ReadInt16 is little-endian. Masking with the non-negative 32639 keeps the value
-            ' between 0 and 32639, so CShort cannot overflow.
-            MyInt(Index) = CShort(x.ReadInt16 And 32639)
+            ' ReadInt16 is little-endian and keeps the sample's sign.
+            MyInt(Index) = x.ReadInt16
         Next
         x.Close()
         x = Nothing

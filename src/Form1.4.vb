@@ -248,11 +248,16 @@ Partial Public Class Form1
 
       Dim MyFiles As New IO.FileInfo(Datei2)
       NoteText.Text = ""
+      NoteText.Tag = ""
+      NoteDatei = ""
       ' Without the XML file the note is not read either, because the note path comes from the XML
       ' path.
       If MyFiles.Exists <> True Then
         ListView1.Items.Clear()
         NoteText.Text = "No note"
+        LabOriginal.BackColor = Color.Gray
+        Labunknown.BackColor = Color.OrangeRed
+        LabMani.BackColor = Color.Gray
         Exit Sub
       End If
 
@@ -285,6 +290,7 @@ Partial Public Class Form1
         If MyFiles.Exists Then
           stringreader = My.Computer.FileSystem.ReadAllText(Datei)
           NoteText.Text = stringreader
+          NoteText.Tag = stringreader
         End If
 
 

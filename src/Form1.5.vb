@@ -78,6 +78,7 @@ Partial Public Class Form1
 		Else
 			Me.StartPosition = FormStartPosition.WindowsDefaultLocation
 		End If
+		WinPos = 0
 		WinPos = FileLen("iPlayer_Setup.xml")
 		If WinPos <> 0 Then
 			Konfig.setup_lesen()

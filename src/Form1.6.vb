@@ -492,7 +492,7 @@ Partial Public Class Form1
 
         If Konfig.PlStorePath.Text = "" And Not JustPlayer Then Exit Sub
 
-        If Not ArchievEin Then
+        If Not ArchievEin And Not JustPlayer Then
 
             If Periode = "" Then Exit Sub
             If LedShow.BackColor = Color.Gray Then Exit Sub

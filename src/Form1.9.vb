@@ -322,7 +322,7 @@ Partial Public Class Form1
     Private Sub EditNote_Click(sender As Object, e As EventArgs) Handles EditNote.Click
 
 
-        ' The Tag holds the last saved text, so an unchanged note is not written again.
+        ' The Tag holds the note as loaded or last saved, so an unchanged note is not written again.
         If NoteText.Text <> NoteText.Tag Then
             NoteText.Tag = NoteText.Text
             NoteSchreiben()

@@ -519,9 +519,9 @@ Public Class Konfig
         Form1.Period.Visible = True
         Form1.ShowDir.Visible = True
         Form1.TagFilter.Visible = True
-        Form1.MLcopy.Visible = True
-        Form1.MLauss.Visible = True
-        Form1.MLdel.Visible = True
+        Form1.MLcopy.Visible = AlCopy.Checked
+        Form1.MLauss.Visible = AllCutOut.Checked
+        Form1.MLdel.Visible = AlDelete.Checked
         Form1.MLmall.Visible = True
         Form1.EE.Visible = True
         Form1.PictureBoxTag.Visible = True

@@ -5,6 +5,8 @@ Public Class J01StartTests
     <Fact>
     Public Sub StartWithoutSetupLogsAndAsksForSetup()
         Spiele(Sub()
+                   ' A place saved by an earlier exit does not count as a setup.
+                   File.WriteAllLines("PlayerPos.txt", {"120", "80"})
                    Dim f As Form1 = Starte()
                    Assert.True(f.Visible)
                    Assert.Contains("Start-up Version", File.ReadAllText("iPlay_Sys_Log.txt"))

@@ -29,6 +29,7 @@ Public Class J02SetupTests
                    Assert.Equal("Desk 7", k.PlayerName.Text)
                    Assert.Equal(store, k.PlStorePath.Text)
                    Assert.Equal("Desk 7", f.RHeader.Text)
+                   Assert.False(f.MLcopy.Visible)
 
                    ' ExitNoSave leaves the file as it is.
                    Dim gespeichert As String = File.ReadAllText("iPlayer_Setup.xml")
@@ -36,6 +37,8 @@ Public Class J02SetupTests
                    k.PlayerName.Text = "Desk 8"
                    k.ExitNoSave.PerformClick()
                    Assert.Equal(gespeichert, File.ReadAllText("iPlayer_Setup.xml"))
+                   Assert.False(f.MLcopy.Visible)
+                   Assert.True(f.MLdel.Visible)
 
                    ixbeDex.My.MyProject.Forms.Form1 = Nothing
                    ixbeDex.My.MyProject.Forms.Konfig = Nothing

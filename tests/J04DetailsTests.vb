@@ -33,6 +33,8 @@ Public Class J04DetailsTests
                    Assert.Equal(Aufnahmen(2), f.OrgUrl.Text)
                    Assert.Equal("No note", f.NoteText.Text)
                    Assert.Equal(0, f.ListView1.Items.Count)
+                   Assert.Equal(Color.OrangeRed, f.Labunknown.BackColor)
+                   Assert.Equal(Color.Gray, f.LabMani.BackColor)
                End Sub)
     End Sub
 

@@ -15,7 +15,7 @@ Public Class J11MediaPlayerTests
                    File.WriteAllBytes(medien & "c.avi", New Byte(65535) {})
                    File.WriteAllText(medien & "notes.txt", "no media")
                    Einrichten(Ablage(), Sub(k) k.NormAudio.Checked = True)
-                   File.WriteAllText("iPlayer_User_Setup.xml", "<User_Setup><General Show=""ON"" Periode=""2026_11"" BrowsePath=""" & medien & """ /></User_Setup>")
+                   File.WriteAllText("iPlayer_User_Setup.xml", "<User_Setup><General BrowsePath=""" & medien & """ /></User_Setup>")
                    Dim f As Form1 = Starte()
                    Assert.True(f.JustPlay.Visible)
                    f.JustPlay.PerformClick()

@@ -1,7 +1,7 @@
 ' Stand-in for the Windows Media Player ActiveX control (AxWMPLib / WMPLib), a renderer that
 ' does not exist here. It plays no sound: a clip "plays" by its position running on in real
-' time, a WAV's duration comes from its header, and the state changes are raised afterwards on
-' the UI thread, as the real control does.
+' time and a WAV's duration comes from its header. stop() and pause() raise their state change
+' during the call; a start and a clip's end are raised afterwards by its timer on the UI thread.
 Imports System.ComponentModel
 Imports System.IO
 
@@ -110,27 +110,33 @@ Namespace AxWMPLib
             If state <> 3 Then Exit Sub
             startPosition = Position
             clock.Reset()
-            SetState(2)
+            SetState(2, True)
         End Sub
 
-        Friend Sub StopClip()
+        Friend Sub StopClip(Optional ByVal now As Boolean = False)
             clock.Reset()
             startPosition = 0
             If Playing Is Me Then Playing = Nothing
-            If state = 2 OrElse state = 3 Then SetState(1)
+            If state = 2 OrElse state = 3 Then SetState(1, now)
         End Sub
 
-        Private Sub SetState(ByVal newState As Integer)
+        ''' <summary>Queues the change; now raises it, after those still queued, before returning.</summary>
+        Private Sub SetState(ByVal newState As Integer, Optional ByVal now As Boolean = False)
             If newState = state Then Exit Sub
             state = newState
             pending.Enqueue(newState)
+            If now Then RaisePending()
+        End Sub
+
+        Private Sub RaisePending()
+            While pending.Count > 0
+                RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(pending.Dequeue()))
+            End While
         End Sub
 
         Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs)
             If state = 3 AndAlso Position >= currentMedia.duration Then StopClip()
-            While pending.Count > 0
-                RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(pending.Dequeue()))
-            End While
+            RaisePending()
         End Sub
 
         ''' <summary>A WAV's length from its header; other media are taken at 128 kbit/s.</summary>
@@ -185,7 +191,7 @@ Namespace AxWMPLib
             End Sub
 
             Public Sub [stop]()
-                player.StopClip()
+                player.StopClip(True)
             End Sub
         End Class
 

@@ -273,9 +273,11 @@ Partial Public Class Form1
                         If Lev2 > Lev3 Then
                             TraChannel = 1
                             Dictate.LC.BackColor = Color.GreenYellow
+                            Dictate.RC.BackColor = Color.Gray
                         Else
                             TraChannel = 2
                             Dictate.RC.BackColor = Color.GreenYellow
+                            Dictate.LC.BackColor = Color.Gray
                         End If
                     Case 1
                         If Lev3 > TransProgressBAR.Value AndAlso Lev2 < 10 Then
@@ -366,6 +368,7 @@ Partial Public Class Form1
                         ActualClip = ""
                         NRecPlay()
                     Else
+                        inPlay = False
                         StopPlayer()
                     End If
                 Case 3
@@ -385,6 +388,7 @@ Partial Public Class Form1
                         RecPosition2.Maximum = CInt(MediaPlayer1.currentMedia.duration)
                         Dictate.TrackBar2.Maximum = RecPosition2.Maximum
                         PlayerStart = False
+                        inPlay = True
                         LedPlay.BackColor = Color.GreenYellow
                         GLswitch(False)
                         LedPause.BackColor = Color.Gray

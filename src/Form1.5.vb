@@ -419,9 +419,9 @@ Partial Public Class Form1
 		Else
 			LedMyV.BackColor = Color.Gray
 		End If
-		' The label shows the volume below 100 as a negative number. For example a slider value of
+		' The labels show the volume below 100 as a negative number. For example a slider value of
 		' 70 shows "-30".
-		VolVal.Text = -(100 - Volsumme2.Value).ToString
+		ReglerUebernehmen()
 	End Sub
 	
 	Private Sub GoKonfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoKonfig.Click

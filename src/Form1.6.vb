@@ -867,6 +867,8 @@ Partial Public Class Form1
         Dim v As Integer = Val(RecCNT.Text) - 1
 
         If v <= 0 Then v = Val(PlistCnt.Text)
+        ' With Looping on, the stop below steps RecCNT forward once more (NRecPlay).
+        If LedLoop.BackColor = Color.GreenYellow And MediaPlayer1.playState <> WMPLib.WMPPlayState.wmppsStopped Then v = v - 1
 
         RecCNT.Text = v.ToString("00")
 

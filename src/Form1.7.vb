@@ -420,14 +420,15 @@ Partial Public Class Form1
             PlayerManualStop = True
             MediaPlayer1.Ctlcontrols.stop()
             MainLog.SelectedItems.Clear()
-            ' Selects the first MainLog entry equal to OrgUrl.Text and resets both counters to
-            ' "01". With no match, nothing is selected.
+            ' Selects the first MainLog entry equal to OrgUrl.Text and makes it the one-entry
+            ' playlist, both counters "01". With no match, nothing is selected.
             For k As Integer = 0 To MainLog.Items.Count - 1  'wer ist in der Mainlog=
                 If MainLog.Items.Item(k).ToString = OrgUrl.Text Then
                     MainLog.SetSelected(k, True)
                     Status.Text = "Record selected"
                     RecCNT.Text = "01"
                     PlistCnt.Text = "01"
+                    Playlist(1) = OrgUrl.Text
                     Selected = True
                     Exit Sub
                 End If

@@ -680,7 +680,7 @@ Partial Public Class Form1
             stellAussDa()
         Else
             If AussB.Tag = 0 Then
-                If Val(AussB.Tag) = Val(AussA.Tag) Then
+                If RecPosition2.Value = Val(AussA.Tag) Then
                     Exit Sub
                 Else
                     AussB.Tag = RecPosition2.Value.ToString

@@ -418,6 +418,18 @@ Partial Public Class Form1
         SMyVol = False
 
     End Sub
+
+    ''' <summary>
+    ''' Sets the player's volume and balance and the three labels from the sliders, as their
+    ''' Scroll handlers do, after code set the sliders: setting Value raises no Scroll.
+    ''' </summary>
+    Private Sub ReglerUebernehmen()
+        MediaPlayer1.settings.volume = Volsumme2.Value
+        VolVal.Text = If(Volsumme2.Value = 50, "0", If(Volsumme2.Value = 0, "-", CStr(Volsumme2.Value - 100)))
+        leftVal.Text = If(LeftVolume2.Value = 0, "-", CStr(LeftVolume2.Value * 2 - 100))
+        RightVal.Text = If(RightVolume2.Value = 0, "-", CStr(RightVolume2.Value * 2 - 100))
+        Set_Balance()
+    End Sub
     Private Sub Button3_Click_1(sender As Object, e As EventArgs)
         Volsumme2.Value = 100
     End Sub
@@ -531,6 +543,7 @@ Partial Public Class Form1
             LeftVolume2.Value = LeftVolume2.Tag
             RightVolume2.Value = RightVolume2.Tag
             Volsumme2.Value = Volsumme2.Tag
+            ReglerUebernehmen()
         Else
             ' The current values are saved into the Tags before they are overwritten with full
             ' volume (100) and centred balance (50).
@@ -542,6 +555,7 @@ Partial Public Class Form1
             RightVolume2.Value = 50
             LedMyV.BackColor = Color.Gray
             Button3.Tag = "100"
+            ReglerUebernehmen()
             VolVal.Text = "100"
         End If
 

@@ -28,9 +28,26 @@ Public Class J05PlaybackTests
                    f.Pause.PerformClick()
                    Erwarte(Function() f.Status.Text = "Play")
 
+                   ' Next and Prev with Looping on; the pinned recording stays loaded.
+                   f.NextRecord.PerformClick()
+                   Erwarte(Function() f.OrgUrl.Text = Aufnahmen(1) AndAlso f.Status.Text = "Play")
+                   f.PrevRecord.PerformClick()
+                   Erwarte(Function() f.OrgUrl.Text = Aufnahmen(0) AndAlso f.Status.Text = "Play")
+                   f.NextRecord.PerformClick()
+                   Erwarte(Function() f.OrgUrl.Text = Aufnahmen(1) AndAlso f.Status.Text = "Play")
                    f.PInning.PerformClick()
-                   Assert.Equal({0}, f.MainLog.SelectedIndices.Cast(Of Integer)())
+                   Assert.Equal({1}, f.MainLog.SelectedIndices.Cast(Of Integer)())
                    Assert.Equal("01", f.RecCNT.Text)
+                   Pause(1500)
+                   Assert.Equal(Aufnahmen(1), f.OrgUrl.Text)
+
+                   ' One press plays again after a recording ended by itself.
+                   f.Looping.PerformClick()
+                   f.ButPlay.PerformClick()
+                   Erwarte(Function() f.Status.Text = "Play")
+                   Erwarte(Function() f.Status.Text = "Stop")
+                   f.ButPlay.PerformClick()
+                   Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(1))
 
                    f.EE.PerformClick()
                    Assert.Equal("", f.OrgUrl.Text)

@@ -46,6 +46,8 @@ Public Class J06AbLoopTests
                    f.RecPosition2.Value = 125 Mod 20
                    f.AussLoop.PerformClick()
                    Assert.Equal("00:05", f.AussA.Text)
+                   f.AussLoop.PerformClick()
+                   Assert.Equal("--:--", f.AussB.Text)
                    f.RecPosition2.Value = 9
                    f.AussLoop.PerformClick()
                    Assert.Equal("00:09", f.AussB.Text)

@@ -32,9 +32,14 @@ Public Class J07VolumeTests
                    f.Button3.PerformClick()
                    Assert.Equal(100, f.Volsumme2.Value)
                    Assert.Equal("100", f.VolVal.Text)
+                   Assert.Equal(100, f.MediaPlayer1.settings.volume)
+                   Assert.Equal(0, f.MediaPlayer1.settings.balance)
+                   Assert.Equal("0", f.RightVal.Text)
                    f.Button3.PerformClick()
                    Assert.Equal(80, f.Volsumme2.Value)
                    Assert.Equal(40, f.RightVolume2.Value)
+                   Assert.Equal(-20, f.MediaPlayer1.settings.balance)
+                   Assert.Equal("-20", f.RightVal.Text)
 
                    f.SetMyVol.PerformClick()
                    Assert.Equal(Color.GreenYellow, f.LedMyV.BackColor)
@@ -45,11 +50,15 @@ Public Class J07VolumeTests
                    f.MyVol.PerformClick()
                    Assert.Equal(80, f.Volsumme2.Value)
                    Assert.Equal(40, f.RightVolume2.Value)
+                   Assert.Equal(80, f.MediaPlayer1.settings.volume)
+                   Assert.Equal("-20", f.VolVal.Text)
 
                    ixbeDex.My.MyProject.Forms.Form1 = Nothing
                    f = Starte()
                    Assert.Equal(80, f.Volsumme2.Value)
                    Assert.Equal(80, f.MediaPlayer1.settings.volume)
+                   Assert.Equal(-20, f.MediaPlayer1.settings.balance)
+                   Assert.Equal("-20", f.RightVal.Text)
                    Assert.Equal(Color.GreenYellow, f.LedMyV.BackColor)
                End Sub)
     End Sub

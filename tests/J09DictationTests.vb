@@ -47,6 +47,14 @@ Public Class J09DictationTests
                    Erwarte(Function() d.RC.BackColor = Color.GreenYellow AndAlso f.Status.Text = "Paused")
                    Assert.Equal(Color.Gray, d.LC.BackColor)
                    Assert.InRange(f.MediaPlayer1.Ctlcontrols.currentPosition, 2, 2.5)
+
+                   ' A second transcription lights only the active channel.
+                   f.Button1.PerformClick()
+                   f.Button1.PerformClick()
+                   f.ButStop.PerformClick()
+                   f.ButPlay.PerformClick()
+                   Erwarte(Function() d.LC.BackColor = Color.GreenYellow)
+                   Assert.Equal(Color.Gray, d.RC.BackColor)
                End Sub)
     End Sub
 

@@ -125,14 +125,14 @@ Partial Public Class Form1
                 Else
 
                     ' we're disconnected.
-                    client.Close()
+                    RCclient.Close()
                     con.xstreamr.Close()
                     RCt.Abort()
                 End If
             Catch
                 ' Any read error drops the connection from list before the thread ends.
                 list.Remove(con)
-                client.Close()
+                RCclient.Close()
                 con.xstreamr.Close()
                 RCt.Abort()
                 Exit While
@@ -155,14 +155,12 @@ Partial Public Class Form1
 
             For Each objAdapter In colAdapters
 
-                If RCjustOne Then
+                If Not RCjustOne Then
                     Konfig.OwnTCP.Text = objAdapter.IPAddress(0)
                     Konfig.OwnTCP.Text.Trim()
                     If Konfig.OwnTCP.Text <> "0.0.0.0" Then
                         RCjustOne = True
                     End If
-                Else
-                    Konfig.OwnTCP.Text = "-"
                 End If
             Next
 

@@ -115,6 +115,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 LinkOK = False
                 ReclinkDown()
+                Exit Do
             End Try
         Loop
     End Sub
@@ -127,6 +128,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 iQMLinkOK = False
                 iQMlinkDown()
+                Exit Do
             End Try
         Loop
     End Sub
@@ -156,6 +158,7 @@ Partial Public Class Form1
                                     ' It is accepted only with "_" as its fifth character.
                                     If Mid(MyURL, 5, 1) = "_" Then
                                         BrowseTrack(MyURL)
+                                        EE.PerformClick()
                                         ButPlay.PerformClick()
                                         RCcom = True
                                     Else
@@ -315,6 +318,7 @@ Partial Public Class Form1
                                 End If
                                 Mc = MisC(0, 0)
                                 If Mc > 0 Then
+                                    RRliste.MisCal.Items.Clear()
                                     MCcnt = 0
                                     McLoop = 1
                                     ' Walks all 20 rows from the newest backwards and wraps from 1

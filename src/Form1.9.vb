@@ -251,8 +251,8 @@ Partial Public Class Form1
     Public Sub RRLs()
         DockMyWin()
 
-        ' The saved position is used only when the list is not docked to the form.
-        If Docking = False Then
+        ' The saved position is used only when the list is not docked to the form and was saved.
+        If Docking = False And My.Computer.FileSystem.FileExists(Pfad & "iQMRRliste.txt") Then
             ' File number 88 is closed first so that the open below does not find it already in
             ' use.
             FileClose(88)

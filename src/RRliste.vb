@@ -9,6 +9,8 @@ Public Class RRliste
     Public mouseOffset As Point
     Public Sub New()
         InitializeComponent()
+        ' Set before the window exists: Mono builds the window anew when it changes later.
+        ShowInTaskbar = False
         AddHandler Ueberschrift.MouseDown, AddressOf Ueberschrift_MouseDown
     End Sub
     Sub RufeRueck(ByVal rr As String)
@@ -176,7 +178,6 @@ Public Class RRliste
         If item.Text <> "" And Konfig.CN.Text <> "" Then RufeRueck(item.Text)
     End Sub
     Private Sub RRliste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ShowInTaskbar = False
         ' This makes the label a child of the picture box, so its transparent background shows the
         ' picture. Location (38,0) becomes relative to the picture box, which sits at (0,0), so
         ' the label does not move.

@@ -92,6 +92,14 @@ Public Module Buehne
         Return f
     End Function
 
+    ''' <summary>
+    ''' Starts the built program in the test's working folder as a user does, in a process of its
+    ''' own: the test host lets an error on another thread pass, where the program would end.
+    ''' </summary>
+    Public Function StarteProgramm() As Process
+        Return Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Buehne).Assembly.Location), "ixbeDex.exe") & """") With {.UseShellExecute = False})
+    End Function
+
     ''' <summary>Lets the UI thread work until the condition holds or the time is up.</summary>
     Public Function Warte(ByVal bedingung As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
         Dim uhr As Stopwatch = Stopwatch.StartNew()

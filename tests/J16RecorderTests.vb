@@ -27,12 +27,48 @@ Public Class J16RecorderTests
                        f.RecRST.PerformClick()
                        Assert.Equal("Player:AR", recorder.Lies(ohne:="Player:KA"))
 
+                       ' A track sent while another plays is loaded and plays.
+                       recorder.Sende("TRAC Desk 1!" & Aufnahmen(1))
+                       Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(1))
                        recorder.Sende("TRAC Desk 1!" & Aufnahmen(2))
                        Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(2))
+                       Pause(1500)
+                       Assert.Equal("Play", f.Status.Text)
                        Assert.True(f.PlayRC.Visible)
                        recorder.Sende("STOP")
                        Erwarte(Function() f.Status.Text = "Stop")
                    End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheProgramOutlivesLostLinksAndReconnects()
+        Spiele(Sub()
+                   Dim recorder As New Gegenstelle()
+                   Dim iqm As New Gegenstelle()
+                   Einrichten(Ablage(), Sub(k)
+                                            k.RECIPadr.Text = "127.0.0.1"
+                                            k.RECPort.Text = recorder.Port.ToString()
+                                            k.CN.Text = "77"
+                                            k.iSSPort.Text = iqm.Port.ToString()
+                                        End Sub)
+                   ' Only the started program links up, not the window that the save made here.
+                   ixbeDex.My.MyProject.Forms.Form1 = Nothing
+                   Dim programm As Process = StarteProgramm()
+                   Try
+                       Assert.Equal("Desk 1", recorder.Lies(20000))
+                       Assert.Equal("77", iqm.Lies(20000))
+                       recorder.Dispose()
+                       iqm.Dispose()
+                       Assert.False(programm.WaitForExit(20000))
+                       Using recorder2 As New Gegenstelle(recorder.Port), iqm2 As New Gegenstelle(iqm.Port)
+                           Assert.Equal("Desk 1", recorder2.Lies(30000))
+                           Assert.Equal("77", iqm2.Lies(30000))
+                       End Using
+                       Assert.False(programm.HasExited)
+                   Finally
+                       If Not programm.HasExited Then programm.Kill()
+                   End Try
                End Sub)
     End Sub
 

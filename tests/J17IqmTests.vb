@@ -25,10 +25,13 @@ Public Class J17IqmTests
                        f.iQMLIst.PerformClick()
                        Dim liste As RRliste = ixbeDex.My.MyProject.Forms.RRliste
                        Assert.True(liste.Visible)
-                       Assert.Equal(New Point(f.Left + f.Width, f.Top), liste.Location)
                        Assert.Equal("70SendRecallList", iqm.Lies())
+                       Assert.Equal(New Point(f.Left + f.Width, f.Top), liste.Location)
+                       iqm.Sende("iQM:7000001")
                        iqm.Sende("iQM:7000001")
                        Erwarte(Function() liste.MisCal.Items.Count > 0)
+                       Pause(1500)
+                       Assert.Equal(20, liste.MisCal.Items.Count)
                        Assert.Equal("0301234", liste.MisCal.Items(0).Text)
                        Assert.Equal("0891111", liste.MisCal.Items(0).SubItems(1).Text)
 
@@ -38,6 +41,26 @@ Public Class J17IqmTests
                        liste.ok01.PerformClick()
                        Assert.Equal("72RR070301234" & "77", iqm.Lies())
                    End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UndockedRecallListOpensAndComesBackAtItsPlace()
+        Spiele(Sub()
+                   ' First use: no place saved yet.
+                   File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "iQMRRliste.txt"))
+                   Einrichten(Ablage(), Sub(k) k.iSSPort.Text = "1")
+                   Dim f As Form1 = Starte()
+                   f.iQMLIst.PerformClick()
+                   Dim liste As RRliste = ixbeDex.My.MyProject.Forms.RRliste
+                   Assert.True(liste.Visible)
+                   liste.Location = New Point(200, 150)
+                   f.iQMLIst.PerformClick()
+                   Assert.False(liste.Visible)
+                   f.iQMLIst.PerformClick()
+                   Assert.True(liste.Visible)
+                   Pause(1000)
+                   Assert.Equal(New Point(200, 150), liste.Location)
                End Sub)
     End Sub
 

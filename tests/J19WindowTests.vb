@@ -43,8 +43,7 @@ Public Class J19WindowTests
         Spiele(Sub()
                    Einrichten(Ablage())
                    File.WriteAllLines("PlayerPos.txt", {"100", "50"})
-                   Dim start As New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(J19WindowTests).Assembly.Location), "ixbeDex.exe") & """") With {.UseShellExecute = False}
-                   Dim programm As Process = Process.Start(start)
+                   Dim programm As Process = StarteProgramm()
                    Try
                        Erwarte(Function() File.Exists("iPlay_Sys_Log.txt") AndAlso File.ReadAllText("iPlay_Sys_Log.txt").Contains("Start - UP"), 20000)
                        Pause(1500)

@@ -107,8 +107,8 @@ Public Class Gegenstelle
     Private ReadOnly zeilen As New System.Collections.Concurrent.ConcurrentQueue(Of String)
     Public ReadOnly Port As Integer
 
-    Public Sub New()
-        horcher = New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+    Public Sub New(Optional ByVal stelle As Integer = 0)
+        horcher = New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, stelle)
         horcher.Start()
         Port = CType(horcher.LocalEndpoint, System.Net.IPEndPoint).Port
         horcher.BeginAcceptTcpClient(Sub(ar)

@@ -157,8 +157,8 @@ Partial Public Class Form1
                                     ' "TRAC " takes five characters, so the name starts at char 6.
                                     ' It is accepted only with "_" as its fifth character.
                                     If Mid(MyURL, 5, 1) = "_" Then
-                                        BrowseTrack(MyURL)
                                         EE.PerformClick()
+                                        BrowseTrack(MyURL)
                                         ButPlay.PerformClick()
                                         RCcom = True
                                     Else
@@ -398,8 +398,8 @@ Partial Public Class Form1
                     JustPlayer = False
                     BrowseRecords()
                 End If
-                BrowseTrack(Mid(Satz, Pos + 1, 255))
                 EE.PerformClick()
+                BrowseTrack(Mid(Satz, Pos + 1, 255))
                 PlayRC.Visible = True
                 ButPlay.PerformClick()
                 If Me.WindowState = FormWindowState.Minimized And Konfig.RCpopup.Checked Then Me.WindowState = FormWindowState.Normal

@@ -39,6 +39,8 @@ Public Class J18RemoteControlTests
                            Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(1))
                            w.WriteLine("IPLTRAC_" & Aufnahmen(3) & " 1")
                            Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(3))
+                           w.WriteLine("IPLTRAC_" & Aufnahmen(2) & " 1")
+                           Erwarte(Function() f.Status.Text = "Play" AndAlso f.OrgUrl.Text = Aufnahmen(2))
                            w.WriteLine("IPLSTOP 1")
                            Erwarte(Function() f.Status.Text = "Stop")
                            w.WriteLine("IPLEJEC 1")

@@ -174,6 +174,8 @@ Partial Public Class Form1
 
             If Err.Number <> 0 Then
                 FileOpen(99, Pfad + "iQM_Event_Log.txt", OpenMode.Append, OpenAccess.ReadWrite)
+                PrintLine(99, Now & " Warning:" & Str(Err.Number) & " error in reading network adapters")
+                FileClose(99)
             End If
 
             Exit Sub

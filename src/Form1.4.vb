@@ -313,9 +313,9 @@ Partial Public Class Form1
       VideoSwitch = False
       If JustPlayer Then
 
-        ' The extension is taken from the first dot in the name, and the comparison is
+        ' The extension is taken from the last dot in the name, and the comparison is
         ' case-sensitive. Anything unmatched plays as audio with the player hidden.
-        endung = Mid(OrgUrl.Text, InStr(OrgUrl.Text, "."), 10)
+        endung = IO.Path.GetExtension(OrgUrl.Text)
 
         Select Case endung
           Case ".avi"
@@ -439,7 +439,7 @@ Partial Public Class Form1
             DN = ""
             AN = ""
             CN = ""
-            If n.Attributes("status").Value.Replace("""", "") = "co" Then Connected = True
+            If Rdata(3, nodecount) = "co" Then Connected = True
             If InStr(n.OuterXml, "ep1_number") > 0 Then
               AN = n.Attributes("ep1_number").Value.ToString.Replace("""", "")
               AE = ""
@@ -465,8 +465,8 @@ Partial Public Class Form1
                 LabCalled.Text = " " & AN & " " & DN
 
               End If
-              If LabCaller.Tag = CN Then
-                LabCaller.Text = " " & CN & " " & AE
+              If LabCaller.Tag = AN Then
+                LabCaller.Text = " " & AN & " " & AE
               End If
 
             End If
@@ -509,7 +509,8 @@ Partial Public Class Form1
           ' so the next row still passes the id check at display time. Fields read once per record
           ' (time, object, durations) fill only the record's first column, so the later rows show
           ' them blank. The column left after the last flow element holds only the copied id and
-          ' no status, so it is skipped.
+          ' no status, so it is skipped. Column 99 is the last, so parsing stops there.
+          If nodecount = 99 Then Exit For
           Rdata(0, nodecount + 1) = Rdata(0, nodecount)
           nodecount = nodecount + 1
         Next

@@ -183,9 +183,9 @@ Partial Public Class Form1
 		Dim Schirm1X, Schirm1Y, Schirm2X, Schirm2Y As Integer
 		Schirm1X = Screens(0).Bounds.Size.Width
 		Schirm1Y = Screens(0).Bounds.Size.Height
-		If allscreens = 2 Then
+		If allscreens >= 2 Then
 			Schirm2X = Screens(1).Bounds.Size.Width
-			Schirm2Y = Screens(0).Bounds.Size.Height
+			Schirm2Y = Screens(1).Bounds.Size.Height
 		End If
 		SchirmMaxX = Schirm1X + Schirm2X
 		SchirmMaxY = Schirm1Y + Schirm2Y

@@ -129,6 +129,8 @@ Partial Public Class Form1
         ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles Period.DrawItem
 
         e.DrawBackground()
+        ' With nothing selected or an empty list the index is -1 and there is no text to draw.
+        If e.Index < 0 Then Exit Sub
 
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
 
@@ -195,11 +197,15 @@ Partial Public Class Form1
 
         'Encodierung / Decodierung / File Engine Codierung
 
+        ' Declared outside the Try, so that the Catch can close what is open.
+        Dim Fs_In As FileStream = Nothing
+        Dim fs_Out As FileStream = Nothing
+
         Try
 
             '================= File Einlesen wieder auslesen ==============
 
-            Dim Fs_In As New FileStream(FileName, FileMode.Open)
+            Fs_In = New FileStream(FileName, FileMode.Open)
             Dim Br_In As New BinaryReader(Fs_In)
 
             Dim FileLen As Integer
@@ -215,7 +221,8 @@ Partial Public Class Form1
             Next
 
             Dim tmpByte As Byte
-            For n = 1 To FileLen Step 2
+            ' Pairs are swapped; an odd last byte has no partner and stays where it is.
+            For n = 1 To FileLen - 1 Step 2
 
                 tmpByte = FileBy(n)
                 FileBy(n) = FileBy(n + 1)
@@ -228,7 +235,7 @@ Partial Public Class Form1
 
             'File Schreiben 
 
-            Dim fs_Out As New FileStream(FileName, FileMode.Open)
+            fs_Out = New FileStream(FileName, FileMode.Open)
             Dim Bw_Out As New BinaryWriter(fs_Out)
 
             For n = 1 To FileLen
@@ -243,6 +250,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            If Fs_In IsNot Nothing Then Fs_In.Close()
+            If fs_Out IsNot Nothing Then fs_Out.Close()
             Meldung("Error" & Err.Number.ToString & " in coding/decoding file " & FileName, True)
             CodDec = False
 
@@ -254,10 +263,12 @@ Partial Public Class Form1
 
     Function AudioVerschl(ByVal FileName As String)
 
+        Dim Fs_In As FileStream = Nothing
+
         'Pruefung ob File schon verschl. ist oder nicht
 
         Try
-            Dim Fs_In As New FileStream(FileName, FileMode.Open)
+            Fs_In = New FileStream(FileName, FileMode.Open)
             Dim Br_In As New BinaryReader(Fs_In)
             Dim ByteRead(4) As Byte
             Dim n As Integer
@@ -299,6 +310,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            If Fs_In IsNot Nothing Then Fs_In.Close()
             Meldung("Error" & Err.Number.ToString & " in coding file " & FileName, True)
 
             AudioVerschl = False
@@ -310,11 +322,13 @@ Partial Public Class Form1
 
     Function AudioEntschl(ByVal FileName As String)
 
+        Dim Fs_In As FileStream = Nothing
+
         'Pruefung ob File verschl. ist oder nicht
 
         Try
 
-            Dim Fs_In As New FileStream(FileName, FileMode.Open)
+            Fs_In = New FileStream(FileName, FileMode.Open)
             Dim Br_In As New BinaryReader(Fs_In)
             Dim ByteRead(4) As Byte
             Dim n As Integer
@@ -355,6 +369,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            If Fs_In IsNot Nothing Then Fs_In.Close()
             Meldung("Error" & Err.Number.ToString & " in decoding file " & FileName, True)
 
             AudioEntschl = False

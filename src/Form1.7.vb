@@ -85,7 +85,7 @@ Partial Public Class Form1
                 iQMlinkDown()
             End If
         Catch ex As Exception
-            PingBoolean = False
+            iQMPingBoolean = False
             ' Streams exist only after a successful connect, so they are closed only when
             ' iQMWarschonmal records that one happened.
             If Not iQMclient.Connected And iQMWarschonmal Then
@@ -114,7 +114,11 @@ Partial Public Class Form1
                 Me.Invoke(New DAddItem(AddressOf AddItem), New Object() {streamr.ReadLine})
             Catch ex As Exception
                 LinkOK = False
-                ReclinkDown()
+                ' The LEDs are set on the UI thread too; a form already closed is left as it is.
+                Try
+                    Me.Invoke(New MethodInvoker(AddressOf ReclinkDown))
+                Catch
+                End Try
                 Exit Do
             End Try
         Loop
@@ -171,7 +175,7 @@ Partial Public Class Form1
                             End Select
                     End Select
                     ClearItem()
-                Loop While JobBuffer.Items.Count > 1
+                Loop While JobBuffer.Items.Count > 0
             End If
             ' Blinks the mute button once per tick while mute is on.
             If MuteSwitch Then
@@ -196,7 +200,8 @@ Partial Public Class Form1
                             ' ms happens during playback.
                             If LedPlay.BackColor = Color.Gray Then
                                 ' A closed TcpClient cannot connect again, so each attempt gets a
-                                ' new one.
+                                ' new one, and the old one is closed.
+                                client.Close()
                                 client = New TcpClient()
                                 ServerConnect()
                             End If
@@ -281,6 +286,7 @@ Partial Public Class Form1
                             iqmSendToServer("01SendData" & Val(MisC(0, 0)).ToString("00"))
                         Else
                             If LedPlay.BackColor = Color.Gray Then
+                                iQMclient.Close()
                                 iQMclient = New TcpClient()
                                 iQMConnect()
                             End If

@@ -585,7 +585,7 @@ Partial Public Class Form1
         Else
             RecEneabled = True
         End If
-        If Val(Konfig.RECPort.Text) = 0 Then
+        If Val(Konfig.RECPort.Text) = 0 Or Val(Konfig.RECIPadr.Text) = 0 Then
             RecEneabled = False
         Else
             RecEneabled = True

@@ -630,11 +630,12 @@ Partial Public Class Form1
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         'Spektrum Analyse des Records
 
-        Dim bm As New Bitmap(picWave.Width, picWave.Height)
+        Dim bm As Bitmap
         Dim TPath As String
         ' The record folder depends on the mode: the archive path, the store path plus the current
-        ' period, or the browsed folder, which already ends in a backslash. An entry must be
-        ' selected in MainLog.
+        ' period, or the browsed folder, which already ends in a backslash. Without an entry
+        ' selected in MainLog nothing is drawn.
+        If MainLog.SelectedItems.Count = 0 Then Exit Sub
         If JustPlayer = False Then
             If ArchievEin = True Then
                 TPath = Konfig.BUPath.Text & "\"
@@ -648,6 +649,7 @@ Partial Public Class Form1
         Dim reader As CWAVReader
         reader = New CWAVReader(TPath & MainLog.SelectedItems(0).ToString)
         bm = DrawGraph(reader.GetSoundDataValue)
+        If picWave.Image IsNot Nothing Then picWave.Image.Dispose()
         picWave.Image = bm
 
     End Sub

@@ -103,8 +103,7 @@ Partial Public Class Form1
     Public RecKeepAlive As Integer
     ''' <summary>
     ''' There is only one client and stream field, so this form can hold only one recorder
-    ''' connection at a time. Assigning a new one drops the reference to the old one without closing
-    ''' it.
+    ''' connection at a time. The old one is closed before a new one is assigned.
     ''' </summary>
     Private stream As NetworkStream
     ''' <summary>

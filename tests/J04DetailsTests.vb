@@ -14,7 +14,7 @@ Public Class J04DetailsTests
                    ZeigeMonat(f)
 
                    Klicke(f.MainLog, 0)
-                   Assert.Equal(" 201", f.LabCaller.Text)
+                   Assert.Equal(" 201 Anna", f.LabCaller.Text)
                    Assert.Equal(" 0301111", f.LabCalled.Text)
                    Assert.Equal(" 05", f.LabTTA.Text)
                    Assert.Equal(" A1", f.LabID.Text)

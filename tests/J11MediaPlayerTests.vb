@@ -12,7 +12,8 @@ Public Class J11MediaPlayerTests
                    tag(126) = 7
                    tag.CopyTo(mp3, 4096 - 128)
                    File.WriteAllBytes(medien & "b.mp3", mp3)
-                   File.WriteAllBytes(medien & "c.avi", New Byte(65535) {})
+                   ' A video whose name holds another dot before its extension.
+                   File.WriteAllBytes(medien & "c.v1.avi", New Byte(65535) {})
                    File.WriteAllText(medien & "notes.txt", "no media")
                    Einrichten(Ablage(), Sub(k) k.NormAudio.Checked = True)
                    File.WriteAllText("iPlayer_User_Setup.xml", "<User_Setup><General BrowsePath=""" & medien & """ /></User_Setup>")
@@ -21,13 +22,13 @@ Public Class J11MediaPlayerTests
                    f.JustPlay.PerformClick()
                    Assert.Equal(507, f.Height)
                    Assert.True(f.BrowseDir.Visible)
-                   Assert.Equal({"a.wav", "b.mp3", "c.avi"}, Liste(f).OrderBy(Function(n) n))
+                   Assert.Equal({"a.wav", "b.mp3", "c.v1.avi"}, Liste(f).OrderBy(Function(n) n))
                    f.IOin.PerformClick()
                    Assert.Equal({"a.wav"}, Liste(f))
                    f.IOout.PerformClick()
                    Assert.Equal({"a.wav", "b.mp3"}, Liste(f).OrderBy(Function(n) n))
                    f.AbisZ.PerformClick()
-                   Assert.Equal({"c.avi"}, Liste(f))
+                   Assert.Equal({"c.v1.avi"}, Liste(f))
                    f.IOio.PerformClick()
 
                    Klicke(f.MainLog, Array.IndexOf(Liste(f), "b.mp3"))
@@ -36,9 +37,9 @@ Public Class J11MediaPlayerTests
                    Assert.Equal("7 - Song", f.LabTTA.Text)
                    Assert.Equal("2001", f.CreationT.Text)
 
-                   Klicke(f.MainLog, Array.IndexOf(Liste(f), "c.avi"))
+                   Klicke(f.MainLog, Array.IndexOf(Liste(f), "c.v1.avi"))
                    f.ButPlay.PerformClick()
-                   Erwarte(Function() f.OrgUrl.Text = "c.avi" AndAlso f.Status.Text = "Play")
+                   Erwarte(Function() f.OrgUrl.Text = "c.v1.avi" AndAlso f.Status.Text = "Play")
                    Assert.True(f.MediaPlayer1.Visible)
 
                    f.EE.PerformClick()

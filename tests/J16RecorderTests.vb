@@ -37,6 +37,16 @@ Public Class J16RecorderTests
                        Assert.True(f.PlayRC.Visible)
                        recorder.Sende("STOP")
                        Erwarte(Function() f.Status.Text = "Stop")
+
+                       ' An iQM server that can't be reached leaves the recorder link alone.
+                       Rufe(f, "iQMConnect")
+                       Assert.True(f.PingBoolean)
+                       ' A link the recorder closes turns the LED red, set on the UI thread.
+                       Dim fremd As Boolean = False
+                       AddHandler f.REClink.BackColorChanged, Sub() fremd = fremd Or f.REClink.InvokeRequired
+                       recorder.Dispose()
+                       Erwarte(Function() f.REClink.BackColor = Color.Red)
+                       Assert.False(fremd)
                    End Using
                End Sub)
     End Sub

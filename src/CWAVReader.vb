@@ -37,23 +37,27 @@ Friend Class CWAVReader
 
         ' Load data into the wav class
         If mOpen = True Then
-            mChunkID = ReadChunkID(mWAVStream)
-            mChunkSize = ReadChunkSize(mWAVStream)
-            mFormatID = ReadFormatID(mWAVStream)
-            mSubChunkID = ReadSubChunkID(mWAVStream)
-            mSubChunkSize = ReadSubChunkSize(mWAVStream)
-            mAudioFormat = ReadAudioFormat(mWAVStream)
-            mNumChannels = ReadNumChannels(mWAVStream)
-            mSampleRate = ReadSampleRate(mWAVStream)
-            mByteRate = ReadByteRate(mWAVStream)
-            mBlockAlign = ReadBlockAlign(mWAVStream)
-            mBitsPerSample = ReadBitsPerSample(mWAVStream)
-            mSubChunkIDTwo = ReadSubChunkIDTwo(mWAVStream)
-            mSubChunkSizeTwo = ReadSubChunkSizeTwo(mWAVStream)
-            ' Must run after the data chunk size is read, because it reads that many bytes.
-            mWaveSoundData = ReadWAVSampleData(mWAVStream)
-            ' All values are loaded here, so no property reads the file after construction.
-            mWAVStream.Close()
+            Try
+                mChunkID = ReadChunkID(mWAVStream)
+                mChunkSize = ReadChunkSize(mWAVStream)
+                mFormatID = ReadFormatID(mWAVStream)
+                mSubChunkID = ReadSubChunkID(mWAVStream)
+                mSubChunkSize = ReadSubChunkSize(mWAVStream)
+                mAudioFormat = ReadAudioFormat(mWAVStream)
+                mNumChannels = ReadNumChannels(mWAVStream)
+                mSampleRate = ReadSampleRate(mWAVStream)
+                mByteRate = ReadByteRate(mWAVStream)
+                mBlockAlign = ReadBlockAlign(mWAVStream)
+                mBitsPerSample = ReadBitsPerSample(mWAVStream)
+                mSubChunkIDTwo = ReadSubChunkIDTwo(mWAVStream)
+                mSubChunkSizeTwo = ReadSubChunkSizeTwo(mWAVStream)
+                ' Must run after the data chunk size is read, because it reads that many bytes.
+                mWaveSoundData = ReadWAVSampleData(mWAVStream)
+            Finally
+                ' All values are loaded here, so no property reads the file after construction.
+                ' A read that throws closes the file too.
+                mWAVStream.Close()
+            End Try
         End If
     End Sub
 
@@ -318,40 +322,20 @@ Friend Class CWAVReader
         ' The description says that some of the data files do have chunk data in between
         ' At this point there is always one more chunk of data, we need to find the beginning
         ' of this data.
-        Dim TempChar(0 To 0) As Char
-        Dim mBuff(0 To 0) As Byte
-        Dim Encoder As New ASCIIEncoding
-        ' Bytes are skipped one at a time up to the first "d", so any chunks between the format
-        ' and data chunks are passed over.
-        mBuff = WAVIOstreamReader.ReadBytes(1)
-        TempChar = Encoder.GetChars(mBuff, 0, 1)
+        ' Chunks are passed over by their sizes up to the "data" chunk: first what the format
+        ' chunk holds beyond the 16 bytes read, then each chunk in between. A chunk of odd size
+        ' is followed by a pad byte.
+        Dim Rest As Long = mSubChunkSize - 16 + (mSubChunkSize Mod 2)
         Dim x As String
-        x = TempChar(0)
-        Select Case x
-            Case "d"
-
-            Case Else
-                ' Read data until the beginning "d" char
-                mBuff = WAVIOstreamReader.ReadBytes(1)
-                TempChar = Encoder.GetChars(mBuff, 0, 1)
-                x = TempChar(0)
-                Do Until x = "d"
-                    mBuff = WAVIOstreamReader.ReadBytes(1)
-                    TempChar = Encoder.GetChars(mBuff, 0, 1)
-                    x = TempChar(0)
-                Loop
-                ' The stream is left just after the four-character ID, so the data size read comes
-                ' next.
-                mBuff = WAVIOstreamReader.ReadBytes(3)
-                TempChar = Encoder.GetChars(mBuff, 0, 3)
-                x = "d" & TempChar(0) & TempChar(1) & TempChar(2)
-                Return x
-        End Select
-        mBuff = WAVIOstreamReader.ReadBytes(3)
-        TempChar = Encoder.GetChars(mBuff, 0, 3)
-        x = "d" & TempChar(0) & TempChar(1) & TempChar(2)
-        ' The returned ID always starts with "d".
-        Return x
+        Do
+            WAVIOstreamReader.BaseStream.Seek(Rest, IO.SeekOrigin.Current)
+            x = ReadChunkID(WAVIOstreamReader)
+            ' The stream is left just after the four-character ID, so the data size read comes
+            ' next. At the end of the stream the ID is empty.
+            If x = "data" Or x = "" Then Return x
+            Rest = ReadChunkSize(WAVIOstreamReader)
+            Rest = Rest + (Rest Mod 2)
+        Loop
     End Function
 
 
@@ -464,10 +448,10 @@ Friend Class CWAVReader
         Dim x As New System.IO.BinaryReader(New System.IO.MemoryStream(mWaveSoundData))
         x.BaseStream.Position = 0
         Dim MyInt() As Int16
-        ' The upper bound is Length/2, so an 8-byte buffer gets 5 elements. The loop fills only
-        ' the first 4, and the last element stays 0.
-        ReDim MyInt(0 To (CInt(x.BaseStream.Length / 2)))
-        For Index = 0 To MyInt.Length - 2
+        ' One element per whole 16-bit value, so an 8-byte buffer gets 4 elements and an 11-byte
+        ' buffer 5; an odd last byte is left out.
+        ReDim MyInt(0 To (CInt(x.BaseStream.Length \ 2) - 1))
+        For Index = 0 To MyInt.Length - 1
             ' ReadInt16 is little-endian and keeps the sample's sign.
             MyInt(Index) = x.ReadInt16
         Next

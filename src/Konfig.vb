@@ -152,6 +152,7 @@ Public Class Konfig
                 .WriteEndElement()
 
                 .WriteStartElement("Recorder")
+                .WriteAttributeString("deLp", CType(Form1.AESver(PlayerPW.Text), String))
                 .WriteAttributeString("RECIPadr", CType(Form1.AESver(RECIPadr.Text), String))
                 .WriteAttributeString("RECPort", CType(Form1.AESver(RECPort.Text), String))
                 .WriteEndElement()
@@ -481,14 +482,15 @@ Public Class Konfig
                 Form1.LedJustPlazt.Visible = False
 
             End If
-            ' Turning backup access off only clears Form1.AllowBackup. The visibility of Archiv
-            ' and LedArchiv is not changed here.
+            ' Turning backup access off clears Form1.AllowBackup and hides Archiv and LedArchiv.
             If AllowBackup.Checked = True Then
                 Form1.AllowBackup = True
                 Form1.Archiv.Visible = True
                 Form1.LedArchiv.Visible = True
             Else
                 Form1.AllowBackup = False
+                Form1.Archiv.Visible = False
+                Form1.LedArchiv.Visible = False
             End If
             ' RestartMode runs on both the success and the error path, so Form1 always returns to
             ' player mode.

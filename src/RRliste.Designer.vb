@@ -393,7 +393,7 @@ Partial Class RRliste
         Me.ok15.Location = New System.Drawing.Point(509, 292)
         Me.ok15.Name = "ok15"
         Me.ok15.Size = New System.Drawing.Size(20, 16)
-        Me.ok15.TabIndex = 5
+        Me.ok15.TabIndex = 35
         Me.ok15.UseVisualStyleBackColor = False
         '
         'ok13

@@ -82,6 +82,21 @@ Public Class J02SetupTests
                    k.ExitSave.PerformClick()
                    Assert.Equal(0, Offen)
                    Assert.Equal(gespeichert, File.ReadAllText("iPlayer_Setup.xml"))
+
+                   ' With the old one the new password is saved, and after a new start it guards Setup.
+                   f.GoKonfig.PerformClick()
+                   f.PWTB.Text = "4711"
+                   Rufe(f, "PWTB_KeyPress", f.PWTB, New KeyPressEventArgs(ChrW(13)))
+                   Antworte("OK", Sub(d) d.Controls.OfType(Of TextBox)().First().Text = "4711")
+                   k.ExitSave.PerformClick()
+                   ixbeDex.My.MyProject.Forms.Form1 = Nothing
+                   ixbeDex.My.MyProject.Forms.Konfig = Nothing
+                   f = Starte()
+                   k = ixbeDex.My.MyProject.Forms.Konfig
+                   f.GoKonfig.PerformClick()
+                   f.PWTB.Text = "9999"
+                   Rufe(f, "PWTB_KeyPress", f.PWTB, New KeyPressEventArgs(ChrW(13)))
+                   Assert.True(k.Visible)
                End Sub)
     End Sub
 

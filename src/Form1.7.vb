@@ -114,7 +114,7 @@ Partial Public Class Form1
                 Me.Invoke(New DAddItem(AddressOf AddItem), New Object() {streamr.ReadLine})
             Catch ex As Exception
                 LinkOK = False
-                ' The LEDs are set on the UI thread too; a form already closed is left as it is.
+                ' ReclinkDown sets the LEDs, so it runs on the UI thread; a closed form is left as it is.
                 Try
                     Me.Invoke(New MethodInvoker(AddressOf ReclinkDown))
                 Catch

@@ -105,7 +105,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles innoLogo.Click
+    Private Sub innoLogo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles innoLogo.Click
 
         On Error Resume Next
 

@@ -609,7 +609,7 @@ Partial Public Class Form1
     Private Sub Verwalten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         EE.PerformClick()
     End Sub
-    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SymPlay.Click
+    Private Sub SymPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SymPlay.Click
         PressPlay()
     End Sub
     Private Sub SymEE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SymEE.Click
@@ -727,7 +727,7 @@ Partial Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CNTdir.Click
+    Private Sub CNTdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CNTdir.Click
 
         ' DownCNT switches the time display between counting up and counting down, shown by the
         ' minus sign.

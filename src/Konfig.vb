@@ -32,7 +32,7 @@ Public Class Konfig
     ''' session. The key lasts only until the next reload. TopMost is only switched on here;
     ''' unchecking takes effect only after a save and reload.
     ''' </summary>
-    Public Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitNoSave.Click
+    Public Sub ExitNoSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitNoSave.Click
         If FGmain.Checked = True Then
             Form1.TopMost = True
         End If

@@ -29,7 +29,7 @@ Public Class J19WindowTests
                    Dim about As String = ""
                    ' Mono's message box draws its text itself and keeps it in a field.
                    Antworte("OK", Sub(d) about = String.Join(" ", d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(d)))))
-                   Rufe(f, "PictureBox5_Click", f.innoLogo, EventArgs.Empty)
+                   Rufe(f, "innoLogo_Click", f.innoLogo, EventArgs.Empty)
                    Assert.Contains("Version 10.00", about)
 
                    Antworte("No")

@@ -155,9 +155,9 @@ Partial Public Class Form1
                         Case "PAUS"
                             Pause.PerformClick()
                         Case Else
-                            Select Case Mid(CType(JobBuffer.Items(0), String), 1, 4)
+                            Select Case Mid(JobBuffer.Items(0), 1, 4)
                                 Case "TRAC"
-                                    MyURL = Mid(CType(JobBuffer.Items(0), String), 6, 255)
+                                    MyURL = Mid(JobBuffer.Items(0), 6, 255)
                                     ' "TRAC " takes five characters, so the name starts at char 6.
                                     ' It is accepted only with "_" as its fifth character.
                                     If Mid(MyURL, 5, 1) = "_" Then
@@ -170,7 +170,7 @@ Partial Public Class Form1
                                         SysStatus.Text = "RC: invalid track name"
                                     End If
                                 Case Else
-                                    Meldung("RC: unknown comand " & Mid(CType(JobBuffer.Items(0), String), 1, 5), True)
+                                    Meldung("RC: unknown comand " & Mid(JobBuffer.Items(0), 1, 5), True)
                                     SysStatus.Text = "RC: unknown comand"
                             End Select
                     End Select

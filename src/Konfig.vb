@@ -78,72 +78,72 @@ Public Class Konfig
 
                 .WriteStartElement("General")
                 If InTask.Checked = True Then
-                    .WriteAttributeString("InTask", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("InTask", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("InTask", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("InTask", Form1.AESver("OFF"))
                 End If
                 ' The key is saved here, but Form1.UserSchluessel is set by the exit handlers, not
                 ' by setup_lesen.
-                .WriteAttributeString("DecKey", CType(Form1.AESver(DecKey.Text), String))
+                .WriteAttributeString("DecKey", Form1.AESver(DecKey.Text))
                 .WriteEndElement()
 
                 .WriteStartElement("Player")
-                .WriteAttributeString("PlayerName", CType(Form1.AESver(PlayerName.Text), String))
-                .WriteAttributeString("PlStorePath", CType(Form1.AESver(PlStorePath.Text), String))
-                .WriteAttributeString("BUPath", CType(Form1.AESver(BUPath.Text), String))
-                .WriteAttributeString("myUser", CType(Form1.AESver(myUser.Text), String))
-                .WriteAttributeString("RCport", CType(Form1.AESver(RCport.Text), String))
+                .WriteAttributeString("PlayerName", Form1.AESver(PlayerName.Text))
+                .WriteAttributeString("PlStorePath", Form1.AESver(PlStorePath.Text))
+                .WriteAttributeString("BUPath", Form1.AESver(BUPath.Text))
+                .WriteAttributeString("myUser", Form1.AESver(myUser.Text))
+                .WriteAttributeString("RCport", Form1.AESver(RCport.Text))
                 If FGmain.Checked = True Then
-                    .WriteAttributeString("FGmain", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("FGmain", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("FGmain", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("FGmain", Form1.AESver("OFF"))
                 End If
                 If RecManLog.Checked = True Then
-                    .WriteAttributeString("RecManLog", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("RecManLog", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("RecManLog", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("RecManLog", Form1.AESver("OFF"))
                 End If
                 If AlDelete.Checked = True Then
-                    .WriteAttributeString("AlDelete", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("AlDelete", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("AlDelete", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("AlDelete", Form1.AESver("OFF"))
                 End If
                 If AlCopy.Checked = True Then
                     ' Written as "Alcopy" with a lowercase c. setup_lesen matches that spelling,
                     ' not the control name AlCopy.
-                    .WriteAttributeString("Alcopy", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("Alcopy", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("Alcopy", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("Alcopy", Form1.AESver("OFF"))
                 End If
                 If AllCutOut.Checked = True Then
-                    .WriteAttributeString("AllCutOut", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("AllCutOut", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("AllCutOut", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("AllCutOut", Form1.AESver("OFF"))
                 End If
                 If NormAudio.Checked = True Then
-                    .WriteAttributeString("NormAudio", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("NormAudio", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("NormAudio", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("NormAudio", Form1.AESver("OFF"))
                 End If
                 If NoteEdit.Checked = True Then
-                    .WriteAttributeString("NoteEdit", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("NoteEdit", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("NoteEdit", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("NoteEdit", Form1.AESver("OFF"))
                 End If
                 If RCpopup.Checked = True Then
-                    .WriteAttributeString("RCpopup", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("RCpopup", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("RCpopup", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("RCpopup", Form1.AESver("OFF"))
                 End If
                 If RCmini.Checked = True Then
-                    .WriteAttributeString("RCmini", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("RCmini", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("RCmini", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("RCmini", Form1.AESver("OFF"))
                 End If
                 If AllowBackup.Checked = True Then
-                    .WriteAttributeString("AllowBackup", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("AllowBackup", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("AllowBackup", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("AllowBackup", Form1.AESver("OFF"))
                 End If
                 .WriteEndElement()
 
@@ -152,24 +152,24 @@ Public Class Konfig
                 .WriteEndElement()
 
                 .WriteStartElement("Recorder")
-                .WriteAttributeString("deLp", CType(Form1.AESver(PlayerPW.Text), String))
-                .WriteAttributeString("RECIPadr", CType(Form1.AESver(RECIPadr.Text), String))
-                .WriteAttributeString("RECPort", CType(Form1.AESver(RECPort.Text), String))
+                .WriteAttributeString("deLp", Form1.AESver(PlayerPW.Text))
+                .WriteAttributeString("RECIPadr", Form1.AESver(RECIPadr.Text))
+                .WriteAttributeString("RECPort", Form1.AESver(RECPort.Text))
                 .WriteEndElement()
 
                 .WriteStartElement("iQM")
-                .WriteAttributeString("CN", CType(Form1.AESver(CN.Text), String))
-                .WriteAttributeString("iSSIPadr", CType(Form1.AESver(iSSIPadr.Text), String))
-                .WriteAttributeString("iSSPort", CType(Form1.AESver(iSSPort.Text), String))
+                .WriteAttributeString("CN", Form1.AESver(CN.Text))
+                .WriteAttributeString("iSSIPadr", Form1.AESver(iSSIPadr.Text))
+                .WriteAttributeString("iSSPort", Form1.AESver(iSSPort.Text))
                 If FGiqm.Checked = True Then
-                    .WriteAttributeString("FGiqm", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("FGiqm", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("FGiqm", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("FGiqm", Form1.AESver("OFF"))
                 End If
                 If iQMdock.Checked = True Then
-                    .WriteAttributeString("iQMdock", CType(Form1.AESver("ON"), String))
+                    .WriteAttributeString("iQMdock", Form1.AESver("ON"))
                 Else
-                    .WriteAttributeString("iQMdock", CType(Form1.AESver("OFF"), String))
+                    .WriteAttributeString("iQMdock", Form1.AESver("OFF"))
                 End If
                 .WriteEndElement()
 
@@ -222,7 +222,7 @@ Public Class Konfig
                                         While .MoveToNextAttribute
                                             Select Case .Name
                                                 Case "S2"
-                                                    PlPW = CType(Form1.AESent(.Value), String)
+                                                    PlPW = Form1.AESent(.Value)
                                             End Select
                                         End While
                                     End If
@@ -264,7 +264,7 @@ Public Class Konfig
                                                         InTask.Checked = False
                                                     End If
                                                 Case "DecKey"
-                                                    DecKey.Text = CType(Form1.AESent(.Value), String)
+                                                    DecKey.Text = Form1.AESent(.Value)
                                             End Select
                                         End While
                                     End If
@@ -275,10 +275,10 @@ Public Class Konfig
                                                 ' The password is loaded into both the visible and
                                                 ' the hidden box.
                                                 Case "deLp"
-                                                    PlayerPW.Text = CType(Form1.AESent(.Value), String)
+                                                    PlayerPW.Text = Form1.AESent(.Value)
                                                     PlPW2.Text = PlayerPW.Text
                                                 Case "RECIPadr"
-                                                    RECIPadr.Text = CType(Form1.AESent(.Value), String)
+                                                    RECIPadr.Text = Form1.AESent(.Value)
                                                     ' Both RECIPadr and RECPort set RecEneabled, so the
                                                     ' attribute read last decides. setup_speichern
                                                     ' writes RECPort last, so with its files an empty
@@ -290,7 +290,7 @@ Public Class Konfig
                                                         Form1.RecEneabled = True
                                                     End If
                                                 Case "RECPort"
-                                                    RECPort.Text = CType(Form1.AESent(.Value), String)
+                                                    RECPort.Text = Form1.AESent(.Value)
                                                     If RECPort.Text = "" Then
                                                         Form1.RecEneabled = False
                                                     Else
@@ -304,17 +304,17 @@ Public Class Konfig
                                         While .MoveToNextAttribute
                                             Select Case .Name
                                                 Case "PlayerName"
-                                                    PlayerName.Text = CType(Form1.AESent(.Value), String)
+                                                    PlayerName.Text = Form1.AESent(.Value)
                                                 Case "PlStorePath"
-                                                    PlStorePath.Text = CType(Form1.AESent(.Value), String)
+                                                    PlStorePath.Text = Form1.AESent(.Value)
                                                     ' An empty path becomes "\" so that readPlayerPW
                                                     ' still builds a path from it.
                                                     If PlStorePath.Text = "" Then PlStorePath.Text = "\"
                                                 Case "BUPath"
-                                                    BUPath.Text = CType(Form1.AESent(.Value), String)
+                                                    BUPath.Text = Form1.AESent(.Value)
                                                     If BUPath.Text = "" Then BUPath.Text = "\"
                                                 Case "myUser"
-                                                    myUser.Text = CType(Form1.AESent(.Value), String)
+                                                    myUser.Text = Form1.AESent(.Value)
                                                     ' A fixed user number is copied into Form1's filter,
                                                     ' and the filter is locked. A blank value leaves the
                                                     ' filter editable.
@@ -371,7 +371,7 @@ Public Class Konfig
                                                         Form1.TopMost = False
                                                     End If
                                                 Case "RCport"
-                                                    RCport.Text = CType(Form1.AESent(.Value), String)
+                                                    RCport.Text = Form1.AESent(.Value)
                                                 Case "RCpopup"
                                                     If Form1.AESent(.Value) = "ON" Then
                                                         RCpopup.Checked = True
@@ -411,7 +411,7 @@ Public Class Konfig
                                         While .MoveToNextAttribute
                                             Select Case .Name
                                                 Case "CN"
-                                                    CN.Text = CType(Form1.AESent(.Value), String)
+                                                    CN.Text = Form1.AESent(.Value)
                                                 Case "iSSIPadr"
                                                     ' Tests the stored attribute text before decrypting.
                                                     ' Only an attribute with no text falls back to
@@ -419,10 +419,10 @@ Public Class Konfig
                                                     If .Value = "" Then
                                                         iSSIPadr.Text = "127.0.0.1"
                                                     Else
-                                                        iSSIPadr.Text = CType(Form1.AESent(.Value), String)
+                                                        iSSIPadr.Text = Form1.AESent(.Value)
                                                     End If
                                                 Case "iSSPort"
-                                                    iSSPort.Text = CType(Form1.AESent(.Value), String)
+                                                    iSSPort.Text = Form1.AESent(.Value)
                                                     ' iQM is enabled only when the port is not empty;
                                                     ' the address plays no part.
                                                     If iSSPort.Text = "" Then
@@ -593,7 +593,7 @@ Public Class Konfig
     ''' call this.
     ''' </summary>
     Private Sub Reaarm_Main()
-        Form1.SysStatus.Text = CType(Form1.SysStatus.Tag, String)
+        Form1.SysStatus.Text = Form1.SysStatus.Tag
         Form1.EjectDev()
         Form1.PLTimer.Enabled = True
     End Sub

@@ -110,12 +110,12 @@ Partial Public Class Form1
         On Error Resume Next
 
         Dim ftx As String
-        ftx = "Recording - Player" & Chr(13) & Chr(10) & _
-                "(c) pelvovo AG Musterstadt Germany " & Chr(13) & Chr(10) & _
-                "Art.Nr. xx-yyyyyyy-zzz" & Chr(13) & Chr(10) & _
-                "Edition " & Edition & Chr(13) & Chr(10) & _
-                "Version " & Version & Chr(13) & Chr(10) & _
-                "Build " & Build & Chr(13) & Chr(10) & _
+        ftx = "Recording - Player" & vbCrLf & _
+                "(c) pelvovo AG Musterstadt Germany " & vbCrLf & _
+                "Art.Nr. xx-yyyyyyy-zzz" & vbCrLf & _
+                "Edition " & Edition & vbCrLf & _
+                "Version " & Version & vbCrLf & _
+                "Build " & Build & vbCrLf & _
                 "Assemblies " & Application.ProductVersion.ToString
 
         Dim anzf As MsgBoxResult = MsgBox(ftx, , "Info - pelvovo VoiceRecorder")

@@ -358,9 +358,8 @@ Partial Public Class Form1
     Private Sub MediaPlayer1_PlayStateChange(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent) Handles MediaPlayer1.PlayStateChange
         Dim hours, minutes, seconds As Integer
         Try
-            ' The Windows Media Player play states are 1 = stopped, 2 = paused and 3 = playing.
             Select Case e.newState
-                Case 1
+                Case WMPLib.WMPPlayState.wmppsStopped
                     Timer1.Enabled = False
                     ' The clip restarts only when looping is on and the stop did not come from
                     ' PressStop. Clearing ActualClip comes before NRecPlay.
@@ -371,7 +370,7 @@ Partial Public Class Form1
                         inPlay = False
                         StopPlayer()
                     End If
-                Case 3
+                Case WMPLib.WMPPlayState.wmppsPlaying
                     ' PlayerStart limits this block to the first Playing event of a clip. Resuming
                     ' from pause only re-enables the timer.
                     If PlayerStart Then
@@ -394,7 +393,7 @@ Partial Public Class Form1
                         LedPause.BackColor = Color.Gray
                     End If
                     Timer1.Enabled = True
-                Case 2
+                Case WMPLib.WMPPlayState.wmppsPaused
                     Timer1.Enabled = False
                     Status.Text = "Paused"
                     LedPlay.BackColor = Color.Gray

@@ -460,7 +460,7 @@ Partial Public Class Form1
 	
 	Private Sub PWTB_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PWTB.KeyPress
 		Try
-			If e.KeyChar = ChrW(13) Then
+			If e.KeyChar = ChrW(Keys.Enter) Then
 				PWTB.Visible = False
 				PLabel1.Visible = False
 				' A wrong password just hides the prompt. The box is cleared in either case.
@@ -472,7 +472,7 @@ Partial Public Class Form1
 				End If
 				PWTB.Text = ""
 			End If
-			If e.KeyChar = ChrW(27) Then
+			If e.KeyChar = ChrW(Keys.Escape) Then
 				PWTB.Visible = False
 				PLabel1.Visible = False
 			End If

@@ -131,10 +131,8 @@ Friend Class CWAVReader
     Private Function ReadChunkSize(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 3) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(4)
-        Dim tempSize As Long
         ' The hex string such as "&h00000024" is converted implicitly to Long, here 36.
-        tempSize = GetLittleEndianStringValue(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValue(mBuff)
     End Function
 
     Public ReadOnly Property FormatID() As String
@@ -195,9 +193,7 @@ Friend Class CWAVReader
     Private Function ReadSubChunkSize(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 3) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(4)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValue(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValue(mBuff)
     End Function
 
     Public ReadOnly Property AudioFormat() As Long
@@ -209,10 +205,8 @@ Friend Class CWAVReader
     Private Function ReadAudioFormat(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 1) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(2)
-        Dim tempSize As Long
         ' Two-byte fields use the shorter converter, so bytes 01 00 give "&h0001", which is 1.
-        tempSize = GetLittleEndianStringValueDuplex(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValueDuplex(mBuff)
     End Function
 
     Public ReadOnly Property NumChannels() As Long
@@ -224,9 +218,7 @@ Friend Class CWAVReader
     Private Function ReadNumChannels(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 1) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(2)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValueDuplex(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValueDuplex(mBuff)
     End Function
 
     Public ReadOnly Property SampleRate() As Long
@@ -253,9 +245,7 @@ Friend Class CWAVReader
     Private Function ReadSampleRate(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 3) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(4)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValue(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValue(mBuff)
     End Function
 
     Public ReadOnly Property ByteRate() As Long
@@ -275,9 +265,7 @@ Friend Class CWAVReader
     Private Function ReadByteRate(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 3) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(4)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValue(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValue(mBuff)
     End Function
 
     Public ReadOnly Property BlockAlign() As Long
@@ -289,9 +277,7 @@ Friend Class CWAVReader
     Private Function ReadBlockAlign(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 1) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(2)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValueDuplex(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValueDuplex(mBuff)
     End Function
 
     Public ReadOnly Property BitsPerSample() As Long
@@ -303,9 +289,7 @@ Friend Class CWAVReader
     Private Function ReadBitsPerSample(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 1) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(2)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValueDuplex(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValueDuplex(mBuff)
     End Function
 
     Public ReadOnly Property SubChunkIDTwo() As String
@@ -348,9 +332,7 @@ Friend Class CWAVReader
     Private Function ReadSubChunkSizeTwo(ByVal WAVIOstreamReader As System.IO.BinaryReader) As Long
         Dim mBuff(0 To 3) As Byte
         mBuff = WAVIOstreamReader.ReadBytes(4)
-        Dim tempSize As Long
-        tempSize = GetLittleEndianStringValue(mBuff)
-        Return tempSize
+        Return GetLittleEndianStringValue(mBuff)
     End Function
 
 #End Region

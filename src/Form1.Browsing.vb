@@ -118,7 +118,7 @@ Partial Public Class Form1
                 "Build " & Build & vbCrLf & _
                 "Assemblies " & Application.ProductVersion.ToString
 
-        Dim anzf As MsgBoxResult = MsgBox(ftx, , "Info - pelvovo VoiceRecorder")
+        MsgBox(ftx, , "Info - pelvovo VoiceRecorder")
 
     End Sub
 

@@ -574,14 +574,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub loescheSecDaten(ByVal Ziel As String)
-        Dim meinedatei As String
-
         Try
-            meinedatei = Ziel
             Dim MeinDoc As New XmlDocument
             ' With no resolver, Load fetches no external DTD or entity.
             MeinDoc.XmlResolver = Nothing
-            MeinDoc.Load(meinedatei)
+            MeinDoc.Load(Ziel)
             Try
                 Dim MeinDokList As XmlNodeList
                 MeinDokList = MeinDoc.GetElementsByTagName("summary")
@@ -600,7 +597,7 @@ Partial Public Class Form1
                     MetaNode = MeinNode.SelectSingleNode("SecFC")
                     MetaNode.Attributes("SecFC").Value = ""
                 Next
-                MeinDoc.Save(meinedatei)
+                MeinDoc.Save(Ziel)
             Catch ex As Exception
             End Try
         Catch ex As Exception

@@ -442,7 +442,6 @@ Partial Public Class Form1
                 CNTdir.Create()
             End If
             Period.Text = Periode
-            Dim TTT As String = Now.Day.ToString("00")                             'Bilde Inhalt für Browse Periode
 
             Dim LDir As New DirectoryInfo(Konfig.PlStorePath.Text & Periode & "\")
             Dim NameSuche As String = "*"

@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J13FileTests
+Public Class FileTests
 
     <Fact>
     Public Sub CopyMoveAndDeleteTheMarkedRecordings()

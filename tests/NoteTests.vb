@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J14NoteTests
+Public Class NoteTests
 
     <Fact>
     Public Sub AnEditedNoteIsWrittenAndAnEmptyOneDeleted()

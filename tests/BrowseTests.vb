@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J03BrowseTests
+Public Class BrowseTests
 
     <Fact>
     Public Sub FiltersListTheMatchingRecordings()

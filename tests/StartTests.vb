@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J01StartTests
+Public Class StartTests
 
     <Fact>
     Public Sub StartWithoutSetupLogsAndAsksForSetup()

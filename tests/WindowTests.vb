@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J19WindowTests
+Public Class WindowTests
 
     ''' <summary>Grabs a window's header at (10, 5), moves the mouse and lets the header's handlers move the window.</summary>
     Private Shared Sub Ziehe(ByVal fenster As Form, ByVal kopf As Control, ByVal nach As Point)

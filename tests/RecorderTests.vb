@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J16RecorderTests
+Public Class RecorderTests
 
     <Fact>
     Public Sub RecorderLinkReportsAndIsObeyed()

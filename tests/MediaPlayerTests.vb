@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J11MediaPlayerTests
+Public Class MediaPlayerTests
 
     <Fact>
     Public Sub AnyFoldersMediaFilesAreListedFilteredAndShown()

@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J05PlaybackTests
+Public Class PlaybackTests
 
     <Fact>
     Public Sub SelectedRecordingsPlayOneAfterTheOtherWithLooping()

@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J04DetailsTests
+Public Class DetailsTests
 
     <Fact>
     Public Sub SelectingARecordingShowsItsDetailsCallRecordsAndNote()

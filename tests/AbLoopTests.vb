@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J06AbLoopTests
+Public Class AbLoopTests
 
     <Fact>
     Public Sub PlaybackJumpsBackFromBToA()

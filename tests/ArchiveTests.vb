@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J12ArchiveTests
+Public Class ArchiveTests
 
     <Fact>
     Public Sub BackupRecordingsAreListedByYearAndMonthAndPlayed()

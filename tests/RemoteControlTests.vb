@@ -1,7 +1,7 @@
 Imports System.Net.Sockets
 Imports ixbeDex
 
-Public Class J18RemoteControlTests
+Public Class RemoteControlTests
 
     <Fact>
     Public Sub ClientLinesDriveThePlayer()

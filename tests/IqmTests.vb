@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J17IqmTests
+Public Class IqmTests
 
     <Fact>
     Public Sub MissedCallsFillTheRecallList()

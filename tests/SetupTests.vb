@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J02SetupTests
+Public Class SetupTests
 
     <Fact>
     Public Sub SavedSetupComesBackAndIsApplied()

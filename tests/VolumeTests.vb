@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J07VolumeTests
+Public Class VolumeTests
 
     <Fact>
     Public Sub VolumeBalanceMuteAndMyVolume()

@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J10RescueTests
+Public Class RescueTests
 
     <Fact>
     Public Sub RescueModeListsThisMonthNewestFirst()

@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J15WaveformTests
+Public Class WaveformTests
 
     <Fact>
     Public Sub Button5DrawsTheSelectedRecording()

@@ -1,6 +1,6 @@
 Imports ixbeDex.iPlayer.iPlayer
 
-Public Class J11TagTests
+Public Class Mp3TagTests
 
     <Fact>
     Public Sub AnMp3WithoutTagOrTrackGivesEmptyFields()

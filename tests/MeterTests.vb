@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J08MeterTests
+Public Class MeterTests
 
     <Fact>
     Public Sub MetersFollowTheLevelsAndDouble()

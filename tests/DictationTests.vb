@@ -1,6 +1,6 @@
 Imports ixbeDex
 
-Public Class J09DictationTests
+Public Class DictationTests
 
     <Fact>
     Public Sub DictationWindowDrivesThePlayer()

@@ -628,20 +628,20 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Set_Balance()
-        Dim WhildVal As Double
+        Dim BalanceVal As Double
         If LeftVolume2.Value = 50 Then
             If RightVolume2.Value = 50 Then
-                WhildVal = 0
+                BalanceVal = 0
             Else
-                WhildVal = (100 - RightVolume2.Value * 2) * -1
+                BalanceVal = (100 - RightVolume2.Value * 2) * -1
             End If
         Else
             ' A left value other than 50 decides the balance alone. Left 20 gives 60, left 50 with
             ' right 80 gives (100 - 160) * -1 = 60, and both at 50 give 0.
-            WhildVal = 100 - LeftVolume2.Value * 2
+            BalanceVal = 100 - LeftVolume2.Value * 2
         End If
         ' Windows Media Player balance runs from -100 (full left) to 100 (full right).
-        MediaPlayer1.settings.balance = WhildVal
+        MediaPlayer1.settings.balance = BalanceVal
     End Sub
 
     Private Sub AussPin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AussPin.Click

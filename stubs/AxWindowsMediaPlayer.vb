@@ -89,12 +89,12 @@ Namespace AxWMPLib
         Friend Property Position As Double
             Get
                 Dim p As Double = startPosition
-                If state = 3 Then p += clock.Elapsed.TotalSeconds
+                If state = WMPLib.WMPPlayState.wmppsPlaying Then p += clock.Elapsed.TotalSeconds
                 Return Math.Min(p, currentMedia.duration)
             End Get
             Set(ByVal value As Double)
                 startPosition = Math.Max(0, Math.Min(value, currentMedia.duration))
-                If state = 3 Then clock.Restart()
+                If state = WMPLib.WMPPlayState.wmppsPlaying Then clock.Restart()
             End Set
         End Property
 
@@ -103,21 +103,21 @@ Namespace AxWMPLib
             startPosition = from
             clock.Restart()
             Playing = Me
-            SetState(3)
+            SetState(WMPLib.WMPPlayState.wmppsPlaying)
         End Sub
 
         Friend Sub PauseClip()
-            If state <> 3 Then Exit Sub
+            If state <> WMPLib.WMPPlayState.wmppsPlaying Then Exit Sub
             startPosition = Position
             clock.Reset()
-            SetState(2, True)
+            SetState(WMPLib.WMPPlayState.wmppsPaused, True)
         End Sub
 
         Friend Sub StopClip(Optional ByVal now As Boolean = False)
             clock.Reset()
             startPosition = 0
             If Playing Is Me Then Playing = Nothing
-            If state = 2 OrElse state = 3 Then SetState(1, now)
+            If state = WMPLib.WMPPlayState.wmppsPaused OrElse state = WMPLib.WMPPlayState.wmppsPlaying Then SetState(WMPLib.WMPPlayState.wmppsStopped, now)
         End Sub
 
         ''' <summary>Queues the change; now raises it, after those still queued, before returning.</summary>
@@ -135,7 +135,7 @@ Namespace AxWMPLib
         End Sub
 
         Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs)
-            If state = 3 AndAlso Position >= currentMedia.duration Then StopClip()
+            If state = WMPLib.WMPPlayState.wmppsPlaying AndAlso Position >= currentMedia.duration Then StopClip()
             RaisePending()
         End Sub
 
@@ -179,9 +179,9 @@ Namespace AxWMPLib
             End Property
 
             Public Sub play()
-                If player.state = 2 Then
+                If player.state = WMPLib.WMPPlayState.wmppsPaused Then
                     player.StartClip(player.startPosition)
-                ElseIf player.state <> 3 Then
+                ElseIf player.state <> WMPLib.WMPPlayState.wmppsPlaying Then
                     player.StartClip(player.Position)
                 End If
             End Sub
